@@ -1,0 +1,624 @@
+Partial Public Class DataSet1
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class 库存盘点DataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Public Event 库存盘点RowDeleting As 库存盘点RowChangeEventHandler
+        
+        Public Event 库存盘点RowDeleted As 库存盘点RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Add库存盘点Row(ByVal row As 库存盘点Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Add库存盘点Row( _
+                    ByVal 项目名称 As String,  _
+                    ByVal 规格 As String,  _
+                    ByVal 单位 As String,  _
+                    ByVal 生产厂家 As String,  _
+                    ByVal 有效日期 As Date,  _
+                    ByVal 零售价 As Decimal,  _
+                    ByVal 库存数量 As Integer,  _
+                    ByVal 项目ID As String,  _
+                    ByVal 盘点数量 As Integer,  _
+                    ByVal 盈亏量 As Integer,  _
+                    ByVal 盈亏金额 As Decimal,  _
+                    ByVal 盘点日期 As Date,  _
+                    ByVal 管理员 As String) As 库存盘点Row
+            Dim row库存盘点Row As 库存盘点Row = CType(Me.NewRow,库存盘点Row)
+            Dim columnValuesArray() As Object = New Object() {Nothing, 项目名称, 规格, 单位, 生产厂家, 有效日期, 零售价, 库存数量, 项目ID, 盘点数量, 盈亏量, 盈亏金额, 盘点日期, 管理员}
+            row库存盘点Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row库存盘点Row)
+            Return row库存盘点Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByID(ByVal ID As Integer) As 库存盘点Row
+            Return CType(Me.Rows.Find(New Object() {ID}),库存盘点Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As 库存盘点DataTable = CType(MyBase.Clone,库存盘点DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New 库存盘点DataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.column项目名称 = MyBase.Columns("项目名称")
+            Me.column规格 = MyBase.Columns("规格")
+            Me.column单位 = MyBase.Columns("单位")
+            Me.column生产厂家 = MyBase.Columns("生产厂家")
+            Me.column有效日期 = MyBase.Columns("有效日期")
+            Me.column零售价 = MyBase.Columns("零售价")
+            Me.column库存数量 = MyBase.Columns("库存数量")
+            Me.column项目ID = MyBase.Columns("项目ID")
+            Me.column盘点数量 = MyBase.Columns("盘点数量")
+            Me.column盈亏量 = MyBase.Columns("盈亏量")
+            Me.column盈亏金额 = MyBase.Columns("盈亏金额")
+            Me.column盘点日期 = MyBase.Columns("盘点日期")
+            Me.column管理员 = MyBase.Columns("管理员")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.column项目名称 = New Global.System.Data.DataColumn("项目名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column项目名称)
+            Me.column规格 = New Global.System.Data.DataColumn("规格", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column规格)
+            Me.column单位 = New Global.System.Data.DataColumn("单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column单位)
+            Me.column生产厂家 = New Global.System.Data.DataColumn("生产厂家", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column生产厂家)
+            Me.column有效日期 = New Global.System.Data.DataColumn("有效日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column有效日期)
+            Me.column零售价 = New Global.System.Data.DataColumn("零售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column零售价)
+            Me.column库存数量 = New Global.System.Data.DataColumn("库存数量", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column库存数量)
+            Me.column项目ID = New Global.System.Data.DataColumn("项目ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column项目ID)
+            Me.column盘点数量 = New Global.System.Data.DataColumn("盘点数量", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column盘点数量)
+            Me.column盈亏量 = New Global.System.Data.DataColumn("盈亏量", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column盈亏量)
+            Me.column盈亏金额 = New Global.System.Data.DataColumn("盈亏金额", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column盈亏金额)
+            Me.column盘点日期 = New Global.System.Data.DataColumn("盘点日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column盘点日期)
+            Me.column管理员 = New Global.System.Data.DataColumn("管理员", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column管理员)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+            Me.column项目名称.MaxLength = 255
+            Me.column规格.MaxLength = 255
+            Me.column单位.MaxLength = 255
+            Me.column生产厂家.MaxLength = 255
+            Me.column项目ID.MaxLength = 255
+            Me.column管理员.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function New库存盘点Row() As 库存盘点Row
+            Return CType(Me.NewRow,库存盘点Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New 库存盘点Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(库存盘点Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent 库存盘点RowChanged(Me, New 库存盘点RowChangeEvent(CType(e.Row,库存盘点Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent 库存盘点RowChanging(Me, New 库存盘点RowChangeEvent(CType(e.Row,库存盘点Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent 库存盘点RowDeleted(Me, New 库存盘点RowChangeEvent(CType(e.Row,库存盘点Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent 库存盘点RowDeleting(Me, New 库存盘点RowChangeEvent(CType(e.Row,库存盘点Row), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Remove库存盘点Row(ByVal row As 库存盘点Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DataSet1 = New DataSet1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "库存盘点DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class 药品入库DataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private column入库单号 As Global.System.Data.DataColumn
+        
+        Private column供药单位 As Global.System.Data.DataColumn
+        
+        Private column入库日期 As Global.System.Data.DataColumn
+        
+        Private column项目类型 As Global.System.Data.DataColumn
+        
+        Private column项目名称 As Global.System.Data.DataColumn
+        
+        Private column批号 As Global.System.Data.DataColumn
+        
+        Private column有效日期 As Global.System.Data.DataColumn
+        
+        Private column生产厂家 As Global.System.Data.DataColumn
+        
+        Private column规格 As Global.System.Data.DataColumn
+        
+        Private column单位 As Global.System.Data.DataColumn
+        
+        Private column进货价 As Global.System.Data.DataColumn
+        
+        Private column零售价 As Global.System.Data.DataColumn
+        
+        Private column入库数量 As Global.System.Data.DataColumn
+        
+        Private column过账 As Global.System.Data.DataColumn
+        
+        Private column项目ID As Global.System.Data.DataColumn
+        
+        Private column库存底限 As Global.System.Data.DataColumn
+        
+        Private column助记码 As Global.System.Data.DataColumn
+        
+        Private column管理员 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "药品入库"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 入库单号Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column入库单号
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 供药单位Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column供药单位
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 入库日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column入库日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 项目类型Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column项目类型
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 项目名称Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column项目名称
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 批号Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column批号
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 有效日期Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column有效日期
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 生产厂家Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column生产厂家
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 规格Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column规格
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 单位Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column单位
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 进货价Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column进货价
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 零售价Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column零售价
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 入库数量Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column入库数量
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 过账Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column过账
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 项目IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column项目ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 库存底限Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column库存底限
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 助记码Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column助记码
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property 管理员Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.column管理员
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As 药品入库Row
+            Get
+                Return CType(Me.Rows(index),药品入库Row)
+            End Get
+        End Property
+        
+        Public Event 药品入库RowChanging As 药品入库RowChangeEventHandler
+        
+        Public Event 药品入库RowChanged As 药品入库RowChangeEventHandler
+        
+        Public Event 药品入库RowDeleting As 药品入库RowChangeEventHandler
+        
+        Public Event 药品入库RowDeleted As 药品入库RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Add药品入库Row(ByVal row As 药品入库Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Add药品入库Row( _
+                    ByVal 入库单号 As String,  _
+                    ByVal 供药单位 As String,  _
+                    ByVal 入库日期 As Date,  _
+                    ByVal 项目类型 As String,  _
+                    ByVal 项目名称 As String,  _
+                    ByVal 批号 As String,  _
+                    ByVal 有效日期 As Date,  _
+                    ByVal 生产厂家 As String,  _
+                    ByVal 规格 As String,  _
+                    ByVal 单位 As String,  _
+                    ByVal 进货价 As Decimal,  _
+                    ByVal 零售价 As Decimal,  _
+                    ByVal 入库数量 As Integer,  _
+                    ByVal 过账 As Integer,  _
+                    ByVal 项目ID As String,  _
+                    ByVal 库存底限 As Integer,  _
+                    ByVal 助记码 As String,  _
+                    ByVal 管理员 As String) As 药品入库Row
+            Dim row药品入库Row As 药品入库Row = CType(Me.NewRow,药品入库Row)
+            Dim columnValuesArray() As Object = New Object() {Nothing, 入库单号, 供药单位, 入库日期, 项目类型, 项目名称, 批号, 有效日期, 生产厂家, 规格, 单位, 进货价, 零售价, 入库数量, 过账, 项目ID, 库存底限, 助记码, 管理员}
+            row药品入库Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row药品入库Row)
+            Return row药品入库Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByID(ByVal ID As Integer) As 药品入库Row
+            Return CType(Me.Rows.Find(New Object() {ID}),药品入库Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As 药品入库DataTable = CType(MyBase.Clone,药品入库DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New 药品入库DataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.column入库单号 = MyBase.Columns("入库单号")
+            Me.column供药单位 = MyBase.Columns("供药单位")
+            Me.column入库日期 = MyBase.Columns("入库日期")
+            Me.column项目类型 = MyBase.Columns("项目类型")
+            Me.column项目名称 = MyBase.Columns("项目名称")
+            Me.column批号 = MyBase.Columns("批号")
+            Me.column有效日期 = MyBase.Columns("有效日期")
+            Me.column生产厂家 = MyBase.Columns("生产厂家")
+            Me.column规格 = MyBase.Columns("规格")
+            Me.column单位 = MyBase.Columns("单位")
+            Me.column进货价 = MyBase.Columns("进货价")
+            Me.column零售价 = MyBase.Columns("零售价")
+            Me.column入库数量 = MyBase.Columns("入库数量")
+            Me.column过账 = MyBase.Columns("过账")
+            Me.column项目ID = MyBase.Columns("项目ID")
+            Me.column库存底限 = MyBase.Columns("库存底限")
+            Me.column助记码 = MyBase.Columns("助记码")
+            Me.column管理员 = MyBase.Columns("管理员")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.column入库单号 = New Global.System.Data.DataColumn("入库单号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column入库单号)
+            Me.column供药单位 = New Global.System.Data.DataColumn("供药单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column供药单位)
+            Me.column入库日期 = New Global.System.Data.DataColumn("入库日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column入库日期)
+            Me.column项目类型 = New Global.System.Data.DataColumn("项目类型", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column项目类型)
+            Me.column项目名称 = New Global.System.Data.DataColumn("项目名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column项目名称)
+            Me.column批号 = New Global.System.Data.DataColumn("批号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column批号)
+            Me.column有效日期 = New Global.System.Data.DataColumn("有效日期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column有效日期)
+            Me.column生产厂家 = New Global.System.Data.DataColumn("生产厂家", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column生产厂家)
+            Me.column规格 = New Global.System.Data.DataColumn("规格", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column规格)
+            Me.column单位 = New Global.System.Data.DataColumn("单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column单位)
+            Me.column进货价 = New Global.System.Data.DataColumn("进货价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column进货价)
+            Me.column零售价 = New Global.System.Data.DataColumn("零售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column零售价)
+            Me.column入库数量 = New Global.System.Data.DataColumn("入库数量", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column入库数量)
+            Me.column过账 = New Global.System.Data.DataColumn("过账", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column过账)
+            Me.column项目ID = New Global.System.Data.DataColumn("项目ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column项目ID)
+            Me.column库存底限 = New Global.System.Data.DataColumn("库存底限", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column库存底限)
+            Me.column助记码 = New Global.System.Data.DataColumn("助记码", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column助记码)
+            Me.column管理员 = New Global.System.Data.DataColumn("管理员", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.column管理员)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+            Me.column入库单号.MaxLength = 255
+            Me.column供药单位.MaxLength = 255
+            Me.column项目类型.MaxLength = 255
+            Me.column项目名称.MaxLength = 255
+            Me.column批号.MaxLength = 255
+            Me.column生产厂家.MaxLength = 255
+            Me.column规格.MaxLength = 255
+            Me.column单位.MaxLength = 255
+            Me.column项目ID.MaxLength = 255
+            Me.column助记码.MaxLength = 255
+            Me.column管理员.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function New药品入库Row() As 药品入库Row
+            Return CType(Me.NewRow,药品入库Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New 药品入库Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(药品入库Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent 药品入库RowChanged(Me, New 药品入库RowChangeEvent(CType(e.Row,药品入库Row), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class
