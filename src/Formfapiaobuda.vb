@@ -254,7 +254,7 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 
     ''' <summary>
@@ -262,7 +262,7 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
         Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 
     ''' <summary>
@@ -270,14 +270,14 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
         Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 
     ''' <summary>
     ''' Reloads that day's receipts whenever another date row is selected.
     ''' </summary>
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
-        If DataGridView1.RowCount <> 0 Then
+        If DataGridView1.CurrentRow IsNot Nothing Then
             ' The date cell text goes into like with no wildcard, so it must match the stored
             ' text.
             Dim Sql2g As String = "Select 票号,姓名 From 划价收费 where login=1  and 日期 like  '" & DataGridView1.CurrentRow.Cells(0).Value & "' group by 票号,姓名"
@@ -303,7 +303,7 @@ Public Class Formfapiaobuda
     ''' Reloads the selected receipt's item lines whenever another receipt row is selected.
     ''' </summary>
     Private Sub DataGridView2_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.SelectionChanged
-        If DataGridView2.RowCount <> 0 Then
+        If DataGridView2.CurrentRow IsNot Nothing Then
             ' Quantity and amount are shown net of refunds.
             Dim Sql2s As String = "Select 项目ID,项目名称,规格,单位,零售价,(数量-退款数量) as 数量,(合计金额-退款金额) as 合计金额 From 划价收费 where login=1 and 票号=?"
             Dim Cmd2s As New OleDbCommand(Sql2s, Conn)

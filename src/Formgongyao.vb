@@ -72,7 +72,7 @@ Public Class Formgongyao
         ' Row index is zero-based, so the first row is numbered 1.
         Dim idx As String = System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture)
         Dim b As New SolidBrush(Color.Black)
-        e.Graphics.DrawString(idx, e.InheritedRowStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(idx, sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

@@ -94,7 +94,7 @@ Public Class Formgongyingset
         b = New SolidBrush(Color.Black)
         ' RowIndex is zero-based, so the first row is drawn as 1. The text sits 10 and 4 pixels
         ' inside the row, within the 40-pixel row header.
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
     'F2为添加，F3为删除，ESC为取消
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean

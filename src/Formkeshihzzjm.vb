@@ -61,6 +61,6 @@ Public Class Formkeshihzzjm
         '设置序号
         Dim brush As System.Drawing.SolidBrush = New SolidBrush(Color.Black)
         ' RowIndex is zero-based, so the first row shows 1.
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1), e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 End Class

@@ -166,7 +166,6 @@ Public Class Formtuipiao
                         End If
 
                     Next
-                End If
 
                 '验证是否还有数据
                 Dim Ca As New OleDb.OleDbCommand
@@ -228,6 +227,7 @@ Public Class Formtuipiao
                     End While
 
                 End If
+                End If
             End If
         End If
 
@@ -251,7 +251,6 @@ Public Class Formtuipiao
                             cmdtui.Dispose()
                         End If
                     Next
-                End If
 
 
                 '验证是否还有数据
@@ -370,6 +369,7 @@ Public Class Formtuipiao
                             cmdddt.Dispose()
                         End If
                     End While
+                End If
                 End If
             End If
         End If
@@ -588,13 +588,13 @@ Public Class Formtuipiao
         ' Draws the 1-based row number in the row header, 10 px right of and 4 px below the row's
         ' corner.
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
-        e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
         Dim brush = New SolidBrush(Color.Black)
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
-        e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     Private Sub DataGridView3_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellEndEdit
@@ -634,13 +634,13 @@ Public Class Formtuipiao
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
         Dim brush = New SolidBrush(Color.Black)
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
-        e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
 #End Region
 
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
-        If Me.DataGridView1.RowCount = 0 Then
+        If Me.DataGridView1.CurrentRow Is Nothing Then
 
         Else
 
@@ -671,7 +671,7 @@ Public Class Formtuipiao
 
     Private Sub DataGridView2_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.SelectionChanged
 
-        If Me.DataGridView2.RowCount = 0 Then
+        If Me.DataGridView2.CurrentRow Is Nothing Then
 
         Else
             ' Items of the current ticket with login=1. This is the grid whose 退款数量 cell is

@@ -88,7 +88,7 @@ Public Class Formxiangmulxset
         ' and 4 px down inside the row header.
         Dim brush = New SolidBrush(Black)
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), _
-        e.InheritedRowStyle.Font, brush, CSng(e.RowBounds.Location.X + 10), _
+        sender.Font, brush, CSng(e.RowBounds.Location.X + 10), _
         CSng(e.RowBounds.Location.Y + 4))
     End Sub
     '按键操作

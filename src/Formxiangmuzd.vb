@@ -190,7 +190,7 @@ Public Class Formxiangmuzd
         Dim brush As New SolidBrush(Color.Black)
         ' Draws a 1-based row number in the row header, offset 10 px right and 4 px down from the
         ' row's corner.
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
 
     End Sub
 

@@ -88,7 +88,7 @@ Public Class Formxiangmuzjm
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         ' Draws a 1-based row number in the row header: RowIndex 0 shows "1".
         Dim linebrush = New SolidBrush(Color.Black)
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, linebrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, linebrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

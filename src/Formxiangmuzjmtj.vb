@@ -120,7 +120,7 @@ Public Class Formxiangmuzjmtj
         With Me.DataGridView1
             Dim brush As Brush = New SolidBrush(Color.Black)
             ' Draws a 1-based row number in the row header, e.g. RowIndex 0 shows "1".
-            e.Graphics.DrawString(System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+            e.Graphics.DrawString(System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
         End With
     End Sub
 

@@ -93,7 +93,7 @@ Public Class Formyishengset
         Dim b As New System.Drawing.SolidBrush(Color.Black)
         ' Prints a 1-based row number, so RowIndex 0 shows "1". It is redrawn on every paint, so
         ' numbers close up after a delete.
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
 
     End Sub
 

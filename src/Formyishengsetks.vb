@@ -62,7 +62,7 @@ Public Class Formyishengsetks
         '给DataGridView添加行号
         Dim b As New System.Drawing.SolidBrush(Color.Black)
         ' Shows 1-based row numbers, e.g. RowIndex 0 prints "1".
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
 
     End Sub
 

@@ -191,7 +191,7 @@ Public Class Formyptk
         porw = New SolidBrush(Color.Black)    '定义刷子所用颜色
         ' This draws the 1-based row number in the row header, inset 10 px right and 4 px down.
         ' Row index 0 shows as "1".
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), e.InheritedRowStyle.Font, porw, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, porw, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
         '从0向下循环添加行号，偏移量如下，考虑到了行列标题
     End Sub
     Private Sub delToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles delToolStripMenuItem.Click

@@ -299,9 +299,9 @@ Public Class Formyucundanju
     End Sub
 
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
-        ' The RowCount guard matters because this event also fires while the grid is being bound.
-        ' When the grid is empty there is no current row to read Cells(0) from.
-        If DataGridView1.RowCount <> 0 Then
+        ' The guard matters because this event also fires while the grid is being bound, and then
+        ' there is no current row to read Cells(0) from.
+        If DataGridView1.CurrentRow IsNot Nothing Then
             '显示被选中病人的note数据
 
             Dim Sqlstatement1 As String = "Select ID,票号,项目ID,项目名称,规格,单位,零售价,数量,合计金额 From 预存划价 where 票号=? ORDER BY ID DESC"
