@@ -53,6 +53,16 @@ Friend Module Desk
         Return form
     End Function
 
+    ''' <summary>Logs in through the login window, as the desk starts its day.</summary>
+    Friend Function LoggedIn(Optional ByVal user As String = "admin", Optional ByVal password As String = "admin") As Global.门诊划价收费系统.Formadmin
+        Dim login = Shown(App.Formlogin)
+        login.UsernameTextBox.Text = user
+        login.PasswordTextBox.Text = password
+        login.OK.PerformClick()
+        Application.DoEvents()
+        Return App.Formadmin
+    End Function
+
     ''' <summary>Runs a test's steps on the UI thread, on a fresh database.</summary>
     Friend Sub Run(ByVal steps As Action)
         Dim failure As Exception = Nothing
@@ -75,6 +85,11 @@ Friend Module Desk
 
     Private Sub Fresh()
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            ' The main window asks before it closes and then ends the program, so it is only hidden.
+            If form Is App.Formadmin Then
+                form.Hide()
+                Continue For
+            End If
             If form.Visible Then form.Close()
             form.Dispose()
         Next
@@ -88,6 +103,8 @@ Friend Module Desk
         Execute(File.ReadAllText(Path.Combine(Folder, "menzhen.sql")))
     End Sub
 
+    Private ReadOnly Seeing As New HashSet(Of Form)
+
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not form.Modal OrElse Not form.Visible Then Continue For
@@ -95,9 +112,13 @@ Friend Module Desk
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(form)))
                 form.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-            Else
-                If OnDialog IsNot Nothing Then OnDialog(form)
-                form.Close()
+            ElseIf Seeing.Add(form) Then
+                ' Run after this tick, so that a message box OnDialog brings up gets its answer.
+                form.BeginInvoke(Sub()
+                                     If OnDialog IsNot Nothing Then OnDialog(form)
+                                     form.Close()
+                                     Seeing.Remove(form)
+                                 End Sub)
             End If
         Next
     End Sub

@@ -1,0 +1,3 @@
+Public Class Formback
+
+End Class

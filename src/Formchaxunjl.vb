@@ -1,0 +1,3 @@
+Public Class Formchaxunjl
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formguanyu
+
+End Class

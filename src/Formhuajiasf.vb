@@ -1,0 +1,3 @@
+Public Class Formhuajiasf
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formhuifu
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formjiliangdwset
+
+End Class

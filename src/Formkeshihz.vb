@@ -1,0 +1,3 @@
+Public Class Formkeshihz
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formkeshimx
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formkeshiset
+
+End Class

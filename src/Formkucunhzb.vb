@@ -1,0 +1,3 @@
+Public Class Formkucunhzb
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formkucunmxb
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formkucunpdb
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formlirunb
+
+End Class

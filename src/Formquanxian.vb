@@ -1,0 +1,3 @@
+Public Class Formquanxian
+
+End Class

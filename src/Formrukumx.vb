@@ -1,0 +1,3 @@
+Public Class Formrukumx
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formshoufeigzb
+
+End Class

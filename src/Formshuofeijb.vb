@@ -1,0 +1,3 @@
+Public Class Formshuofeijb
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formtiaojiayk
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formxiangmulxsettj
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formxiangmuzdtj
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formxiangmuzdxg
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formxingmingset
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formyishenghz
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formyishengmx
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formyonghu
+
+End Class

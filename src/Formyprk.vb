@@ -1,0 +1,3 @@
+Public Class Formyprk
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Formyptj
+
+End Class

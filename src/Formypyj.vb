@@ -1,0 +1,3 @@
+Public Class Formypyj
+
+End Class
