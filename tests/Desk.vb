@@ -63,6 +63,14 @@ Friend Module Desk
         Return App.Formadmin
     End Function
 
+    ''' <summary>Types a value into a grid cell and leaves it for another cell of its row.</summary>
+    Friend Sub Edit(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal value As String)
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+        grid.CurrentCell = grid(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> column).Index, row)
+    End Sub
+
     ''' <summary>Runs a test's steps on the UI thread, on a fresh database.</summary>
     Friend Sub Run(ByVal steps As Action)
         Dim failure As Exception = Nothing

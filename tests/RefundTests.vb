@@ -14,14 +14,6 @@ Public Class RefundTests
         Return CInt(Scalar("select 库存数量 from 库存明细 where 项目ID=?", id))
     End Function
 
-    ''' <summary>Types a value into a grid cell and leaves it for another cell of its row.</summary>
-    Friend Shared Sub Edit(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal value As String)
-        grid.CurrentCell = grid(column, row)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = value
-        grid.CurrentCell = grid(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> column).Index, row)
-    End Sub
-
     Private Shared Function ItemRow(ByVal form As Formtuipiao, ByVal name As String) As Integer
         Return form.DataGridView3.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = name).Index
     End Function
