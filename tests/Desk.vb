@@ -71,6 +71,25 @@ Friend Module Desk
         grid.CurrentCell = grid(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible AndAlso c.Index <> column).Index, row)
     End Sub
 
+    ''' <summary>Presses a key in a control: KeyDown, then KeyPress for a character key, then KeyUp.</summary>
+    Friend Sub Press(ByVal control As Control, ByVal key As Keys)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim down As New KeyEventArgs(key)
+        GetType(Control).GetMethod("OnKeyDown", flags).Invoke(control, {down})
+        If Not down.SuppressKeyPress AndAlso (key = Keys.Enter OrElse key = Keys.Escape) Then
+            GetType(Control).GetMethod("OnKeyPress", flags).Invoke(control, {New KeyPressEventArgs(ChrW(If(key = Keys.Enter, 13, 27)))})
+        End If
+        GetType(Control).GetMethod("OnKeyUp", flags).Invoke(control, {New KeyEventArgs(key)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses a command key (F2, Esc...) in a form, as its ProcessCmdKey sees it.</summary>
+    Friend Sub Key(ByVal form As Form, ByVal key As Keys)
+        Dim msg As New Message
+        form.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {msg, key})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Runs a test's steps on the UI thread, on a fresh database.</summary>
     Friend Sub Run(ByVal steps As Action)
         Dim failure As Exception = Nothing
