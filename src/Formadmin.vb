@@ -286,9 +286,9 @@ Public Class Formadmin
     End Function
 
     Private Sub updataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updataToolStripMenuItem.Click
-        ' Opens the address with the system's default handler. Nothing is downloaded or compared
-        ' here.
-        System.Diagnostics.Process.Start("http://www.vendor.example")
+        ' Opens the address with the desktop's default handler (xdg-open). Nothing is downloaded or
+        ' compared here.
+        System.Diagnostics.Process.Start("xdg-open", "http://www.vendor.example")
     End Sub
 
     Private Sub ruanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ruanToolStripMenuItem.Click
