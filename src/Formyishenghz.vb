@@ -1,3 +1,58 @@
-Public Class Formyishenghz
+Imports System.Data.OleDb
+Imports System.Data.Common
 
+Public Class Formyishenghz
+    Dim Conn As OleDbConnection
+    Dim Provider = "Provider=Microsoft.ACE.OLEDB.12.0"
+    Dim Database = "Data Source=" & Application.StartupPath & "\database\menzhen.accdb;Jet OLEDB:Database password=YOUR_DB_PASSWORD"
+
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Select Case keyData
+            Case Keys.F2
+                Button1_Click(Nothing, Nothing)
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Function
+
+    Private Sub Formyishenghz_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Conn = New OleDbConnection(Provider & ";" & Database)
+        Conn.Open()
+        Dim dataReader As OleDbDataReader = New OleDbCommand("Select 名称 From 医生设置", Conn).ExecuteReader()
+        While dataReader.Read()
+            ComboBox1.Items.Add(dataReader.Item("名称"))
+        End While
+        DateTimePicker1.Value = DateAdd("d", -7, Now)
+        DateTimePicker2.Value = Now
+        Button1_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub Formyishenghz_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Charged rows (login=1) of the range, per doctor; an empty box means every doctor. A start
+        ' after the end matches no row.
+        Dim Sql As String = "select 医生,sum(合计金额) as 合计金额,sum(退款金额) as 退款金额,sum(合计金额-退款金额) as 实收金额 from 划价收费 where login=1 and 日期 between ? and ?"
+        If Trim(ComboBox1.Text) <> "" Then Sql = Sql & " and 医生=?"
+        Dim Cmd As New OleDbCommand(Sql & " group by 医生 order by 医生", Conn)
+        Cmd.Parameters.AddWithValue("?", DateTimePicker1.Value.Date)
+        Cmd.Parameters.AddWithValue("?", DateTimePicker2.Value.Date)
+        If Trim(ComboBox1.Text) <> "" Then Cmd.Parameters.AddWithValue("?", Trim(ComboBox1.Text))
+        Dim da As New OleDbDataAdapter
+        da.SelectCommand = Cmd
+        Dim ds As New DataSet
+        da.TableMappings.Add(New DataTableMapping("customers", "mapcust"))
+        da.Fill(ds, "customers")
+        DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "mapcust"
+        For i As Integer = 1 To 3
+            DataGridView1.Columns(i).DefaultCellStyle.Format = "N2"
+        Next
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class
