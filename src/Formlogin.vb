@@ -15,10 +15,25 @@ Public Class Formlogin
         ' The password is kept as its MD5, as Formyonghuxg stores it.
         Conn = New OleDbConnection(Provider & ";" & Database)
         Conn.Open()
-        Dim cmd As New OleDbCommand("select Password from 用户管理 where Name =?", Conn)
+        Dim cmd As New OleDbCommand("select * from 用户管理 where Name =?", Conn)
         cmd.Parameters.AddWithValue("@Name", UsernameTextBox.Text)
         Dim dr As OleDbDataReader = cmd.ExecuteReader
         Dim found As Boolean = dr.Read() AndAlso dr("Password") = FormsAuthentication.HashPasswordForStoringInConfigFile(PasswordTextBox.Text, "MD5")
+        If found Then
+            ' The user's permission columns enable the five top menus and the toolbar buttons under them.
+            With Formadmin
+                .mzsfToolStripMenuItem.Enabled = dr("门诊收费") <> 0
+                .ypxxToolStripMenuItem.Enabled = dr("药品信息") <> 0
+                .sjbbToolStripMenuItem.Enabled = dr("统计报表") <> 0
+                .jbszToolStripMenuItem.Enabled = dr("基本设置") <> 0
+                .xtglToolStripMenuItem.Enabled = dr("系统管理") <> 0
+                .ToolStripButton1.Enabled = .mzsfToolStripMenuItem.Enabled
+                .ToolStripButton2.Enabled = .mzsfToolStripMenuItem.Enabled
+                .ToolStripButton3.Enabled = .mzsfToolStripMenuItem.Enabled
+                .ToolStripButton4.Enabled = .ypxxToolStripMenuItem.Enabled
+                .ToolStripButton5.Enabled = .ypxxToolStripMenuItem.Enabled
+            End With
+        End If
         cmd.Dispose()
         Conn.Close()
         If Not found Then
