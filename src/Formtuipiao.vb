@@ -604,7 +604,7 @@ Public Class Formtuipiao
         Dim tsl As Integer = Me.DataGridView3.Item(8, x1).Value
         ' Refund amount is refund quantity times 零售价, e.g. 2 × 12.50 = 25, shown as "25.00".
         Dim tje As String = Me.DataGridView3.Item(8, x1).Value * Me.DataGridView3.Item(6, x1).Value
-        Me.Label5.Text = Format(tje, "0.00")
+        Me.Label5.Text = Format(CDec(tje), "0.00")
         Dim str As Double
         str = DataGridView3.Item(0, x1).Value
         ' A refund quantity above the sold 数量 is rejected and reset to 0, which then clears the

@@ -48,6 +48,7 @@ Public Class RefundTests
                 Dim form As Formtuipiao = Shown(App.Formtuipiao)
                 Dim row As Integer = ItemRow(form, "阿莫西林胶囊")
                 Edit(form.DataGridView3, 8, row, "1")
+                Assert.Equal("12.50", form.Label5.Text)
                 Assert.Equal(12.5D, Scalar("select 退款金额 from 划价收费 where 项目ID='YP001'"))
 
                 Dim receipt As Integer = -1
