@@ -100,7 +100,7 @@ Public Class Formcaigoujh
         Me.BindingSource1.DataMember = "mapcustg"
         Me.DataGridView1.DataSource = BindingSource1
         ' Column indexes 0–9 follow the SELECT order. Changing the column list shifts every
-        ' Columns(n) setting here and in the two reload copies in Button1_Click and CellEndEdit.
+        ' Columns(n) setting here and in the two reload copies in Button1_Click and Reload.
         Me.DataGridView1.Columns(0).Visible = False
         Me.DataGridView1.Columns(1).Width = 80
         Me.DataGridView1.Columns(2).Width = 90
@@ -306,7 +306,11 @@ Public Class Formcaigoujh
             m.ExecuteNonQuery()
             m.Dispose()
         End If
+        ' Mono enters the next cell after this event, so the grid is rebound only after that.
+        BeginInvoke(New MethodInvoker(AddressOf Reload))
+    End Sub
 
+    Private Sub Reload()
         '重新装载数据
         Dim fsh = "Select ID,计划日期,项目名称,规格,单位,生产厂家,供药单位,上次进价,数量,管理员 From 采购计划"
         Dim mmetg As New OleDbCommand(fsh, Conn)

@@ -83,7 +83,7 @@ Public Class Formlb
         Dim ca As New OleDbCommand(sa, Conn)
         Dim ra As OleDbDataReader = ca.ExecuteReader()
         While ra.Read()
-            Formyptk.ComboBox2.Items.Add(ra("类别"))
+            Formyptk.ComboBox1.Items.Add(ra("类别"))
         End While
         ca.Dispose()
     End Sub
