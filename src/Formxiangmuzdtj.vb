@@ -1,3 +1,139 @@
+Imports System.Data.OleDb
 Public Class Formxiangmuzdtj
+    Dim Conn As OleDbConnection
+    Dim Provider = "Provider=Microsoft.ACE.OLEDB.12.0"
+    Dim Database = "Data Source=" & Application.StartupPath & "\database\menzhen.accdb;Jet OLEDB:Database password=YOUR_DB_PASSWORD"
 
+    Private Sub Formxiangmuzdtj_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+    End Sub
+    '打开窗体，列出项目类型和计量单位
+    Private Sub Formxiangmuzdtj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Conn = New OleDbConnection(Provider & ";" & Database)
+        Conn.Open()
+        Dim rd As OleDbDataReader = New OleDbCommand("Select 名称 From 项目类型", Conn).ExecuteReader()
+        While rd.Read()
+            ComboBox1.Items.Add(rd.Item("名称"))
+        End While
+        rd = New OleDbCommand("Select 名称 From 计量单位", Conn).ExecuteReader()
+        While rd.Read()
+            ComboBox2.Items.Add(rd.Item("名称"))
+        End While
+    End Sub
+
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Select Case keyData
+            Case Keys.F2
+                Button1_Click(Nothing, Nothing)
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Function
+    '保存
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Trim(ComboBox1.Text) = "" Then
+            MsgBox("请选择项目类型", MsgBoxStyle.Exclamation, "操作提示")
+            ComboBox1.Focus()
+            Exit Sub
+        End If
+        If Trim(TextBox1.Text) = "" Then
+            MsgBox("请输入项目名称", MsgBoxStyle.Exclamation, "操作提示")
+            TextBox1.Focus()
+            Exit Sub
+        End If
+        If Trim(ComboBox2.Text) = "" Then
+            MsgBox("请选择单位", MsgBoxStyle.Exclamation, "操作提示")
+            ComboBox2.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox5.Text) Then
+            MsgBox("零售价输入的不是数字，请重新输入！", MsgBoxStyle.Exclamation, "操作提示")
+            TextBox5.Clear()
+            TextBox5.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox6.Text) Then
+            MsgBox("库存底限输入的不是数字，请重新输入！", MsgBoxStyle.Exclamation, "操作提示")
+            TextBox6.Clear()
+            TextBox6.Focus()
+            Exit Sub
+        End If
+        Dim command1 As New OleDbCommand("INSERT into 项目收费字典([项目类型],[项目名称],[助记码],[规格],[单位],[生产厂家],[零售价],[库存底限],[管理员]) values(?,?,?,?,?,?,?,?,?)", Conn)
+        command1.Parameters.AddWithValue("?", ComboBox1.Text)
+        command1.Parameters.AddWithValue("?", TextBox1.Text)
+        command1.Parameters.AddWithValue("?", TextBox2.Text)
+        command1.Parameters.AddWithValue("?", TextBox3.Text)
+        command1.Parameters.AddWithValue("?", ComboBox2.Text)
+        command1.Parameters.AddWithValue("?", TextBox4.Text)
+        command1.Parameters.AddWithValue("?", CDec(TextBox5.Text))
+        command1.Parameters.AddWithValue("?", CInt(TextBox6.Text))
+        command1.Parameters.AddWithValue("?", Formlogin.UsernameTextBox.Text)
+        command1.ExecuteNonQuery()
+        command1.Dispose()
+        ' The new item's 项目ID is its own ID as text.
+        Dim id As Object = New OleDbCommand("select max(ID) from 项目收费字典", Conn).ExecuteScalar()
+        Dim command2 As New OleDbCommand("UPDATE 项目收费字典 SET 项目ID=? WHERE ID=?", Conn)
+        command2.Parameters.AddWithValue("?", CStr(id))
+        command2.Parameters.AddWithValue("?", id)
+        command2.ExecuteNonQuery()
+        command2.Dispose()
+        ' The dictionary lists every item again through its own 查询.
+        Formxiangmuzd.TextBox1.Text = ""
+        Formxiangmuzd.Button1.PerformClick()
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Public Function getpy()
+        Dim mzwz As Integer, shuruzfc As String, pychar As String
+        shuruzfc = TextBox1.Text.ToString
+        pychar = ""
+        For mzwz = 1 To Len(shuruzfc)
+            pychar = pychar & getpychar(Mid(shuruzfc, mzwz, 1))
+        Next
+        TextBox2.Text = pychar
+        Return 0
+    End Function
+
+    Public Function getpychar(ByVal as_char As String) As String
+        Dim uni As Object
+        ' Asc gives the GB2312 code under a zh_CN locale; a double-byte character comes back
+        ' negative, so 65536 is added.
+        uni = 65536 + Asc(as_char)
+        If uni >= 45217 And uni <= 45252 Then Return "A"
+        If uni >= 45253 And uni <= 45760 Then Return "B"
+        If uni >= 45761 And uni <= 46317 Then Return "C"
+        If uni >= 46318 And uni <= 46825 Then Return "D"
+        If uni >= 46826 And uni <= 47009 Then Return "E"
+        If uni >= 47010 And uni <= 47296 Then Return "F"
+        If uni >= 47297 And uni <= 47613 Then Return "G"
+        If uni >= 47614 And uni <= 48118 Then Return "H"
+        If uni >= 48119 And uni <= 49061 Then Return "J"
+        If uni >= 49062 And uni <= 49323 Then Return "K"
+        If uni >= 49324 And uni <= 49895 Then Return "L"
+        If uni >= 49896 And uni <= 50370 Then Return "M"
+        If uni >= 50371 And uni <= 50613 Then Return "N"
+        If uni >= 50614 And uni <= 50621 Then Return "O"
+        If uni >= 50622 And uni <= 50905 Then Return "P"
+        If uni >= 50906 And uni <= 51386 Then Return "Q"
+        If uni >= 51387 And uni <= 51445 Then Return "R"
+        If uni >= 51446 And uni <= 52217 Then Return "S"
+        If uni >= 52218 And uni <= 52697 Then Return "T"
+        If uni >= 52698 And uni <= 52979 Then Return "W"
+        If uni >= 52980 And uni <= 53688 Then Return "X"
+        If uni >= 53689 And uni <= 54480 Then Return "Y"
+        If uni >= 54481 And uni <= 62289 Then Return "Z"
+        Return as_char
+    End Function
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        getpy()
+    End Sub
+    '回车跳到下一项
+    Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress, TextBox1.KeyPress, TextBox2.KeyPress, TextBox3.KeyPress, ComboBox2.KeyPress, TextBox4.KeyPress, TextBox5.KeyPress, TextBox6.KeyPress
+        If (e.KeyChar = Chr(13)) Then e.Handled = True : SendKeys.Send("{TAB}")
+    End Sub
 End Class
