@@ -3,7 +3,7 @@ Public Class Formsuoding
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox2.Text = Label3.Text Then
             Formadmin.Show()
-            Me.Hide()
+            Me.Close()
             TextBox2.Clear()
         Else
             MsgBox("密码错误，请重新输入", 0 + 0, "提示")
@@ -18,7 +18,7 @@ Public Class Formsuoding
             ' Enter runs the same check as the unlock button.
             If TextBox2.Text = Label3.Text Then
                 Formadmin.Show()
-                Me.Hide()
+                Me.Close()
                 TextBox2.Clear()
             Else
                 MsgBox("密码错误，请重新输入", 0 + 0, "提示")
