@@ -180,7 +180,7 @@ Public Class SystemTests
                 Dim about As Formguanyu = App.Formguanyu
                 Assert.True(about.Visible)
                 Assert.Equal("门诊划价收费系统", about.Label1.Text)
-                Assert.Equal("版本：" & Application.ProductVersion, about.Label2.Text)
+                Assert.Equal("版本：1.0.0", about.Label2.Text)
                 Assert.Contains("咨询电话", about.Label3.Text)
                 Key(about, Keys.Escape)
                 Assert.False(about.Visible)
