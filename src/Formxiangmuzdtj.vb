@@ -98,7 +98,7 @@ Public Class Formxiangmuzdtj
         Return 0
     End Function
 
-    Public Function getpychar(ByVal as_char As String) As String
+    Public Shared Function getpychar(ByVal as_char As String) As String
         Dim uni As Object
         ' Asc gives the GB2312 code under a zh_CN locale; a double-byte character comes back
         ' negative, so 65536 is added.
