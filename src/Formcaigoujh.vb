@@ -254,7 +254,7 @@ Public Class Formcaigoujh
                     CmdItem.CommandText = "DELETE * from 采购计划 where ID=val('" & (row.Cells(0).Value) & "')"
                     CmdItem.Connection = Conn
                     CmdItem.ExecuteNonQuery()
-                    DataGridView1.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                     CmdItem.Dispose()
                 End If
             Next row

@@ -82,7 +82,7 @@ Public Class Formgongyingset
                     delCmd.ExecuteNonQuery()
                     ' This runs only after the database delete succeeds. Removing the row changes
                     ' only the in-memory table.
-                    DataGridView1.Rows.Remove(r)
+                    CType(r.DataBoundItem, DataRowView).Delete()
                     delCmd.Dispose()
                 End If
             Next

@@ -83,7 +83,7 @@ Public Class Formkeshiset
                     Dim CMD As New OleDbCommand("DELETE * from 科室设置 where ID=val(?)", Conn)
                     CMD.Parameters.AddWithValue("?", Convert.ToString(row.Cells(2).Value))
                     CMD.ExecuteNonQuery()
-                    DataGridView1.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                     CMD.Dispose()
                 End If
             Next

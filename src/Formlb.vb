@@ -76,7 +76,7 @@ Public Class Formlb
         cmd6.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(1).Value))
         cmd6.Connection = Conn
         cmd6.ExecuteNonQuery()
-        DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+        CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
         cmd6.Dispose()
         Formyptk.ComboBox1.Items.Clear()
         Dim sa As String = "Select * From 类别"

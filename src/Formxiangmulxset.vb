@@ -76,7 +76,7 @@ Public Class Formxiangmulxset
                     CMD.Parameters.AddWithValue("@ID", Convert.ToString(row.Cells(2).Value))
                     CMD.Connection = Conn
                     CMD.ExecuteNonQuery()
-                    DataGridView1.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                     CMD.Dispose()
                 End If
             Next

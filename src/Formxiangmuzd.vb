@@ -121,7 +121,7 @@ Public Class Formxiangmuzd
                     ' ExecuteNonQuery throws, the row stays in the grid.
                     ocm.ExecuteNonQuery()
                     '删除记录并释放资源
-                    Me.DataGridView1.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                     ocm.Dispose()
                 End If
             Next   '删除的整行处理完毕

@@ -42,7 +42,7 @@ Public Class Formxingmingset
                 Dim cmd As New OleDbCommand("DELETE * from 患者信息 where ID=val(?)", Conn)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(row.Cells(2).Value))
                 cmd.ExecuteNonQuery()
-                DataGridView1.Rows.Remove(row)
+                CType(row.DataBoundItem, DataRowView).Delete()
             Next
         End If
     End Sub

@@ -74,7 +74,7 @@ Public Class Formyishengset
                     cmd.ExecuteNonQuery()
                     ' The row leaves the grid only after the DELETE has run. If ExecuteNonQuery
                     ' throws, the grid still shows the row.
-                    Me.DataGridView1.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                     cmd.Dispose()
 
                 End If

@@ -91,7 +91,7 @@ Public Class Formyonghu
             CMD.Parameters.AddWithValue("@Name", DataGridView1.CurrentRow.Cells(0).Value)
             CMD.ExecuteNonQuery()
             CMD.Dispose()
-            DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+            CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Delete()
         End If
     End Sub
 

@@ -210,7 +210,7 @@ Public Class Formyptk
                     commandblscdele.Parameters.AddWithValue("@ID", Convert.ToString(item.Cells(0).Value))
                     commandblscdele.Connection = Conn
                     commandblscdele.ExecuteNonQuery()
-                    DataGridView1.Rows.Remove(item)
+                    CType(item.DataBoundItem, DataRowView).Delete()
                     commandblscdele.Dispose()
                 End If
             Next

@@ -220,7 +220,7 @@ Public Class Formyucundanju
                     myCmd1.Connection = Conn
                     myCmd1.ExecuteNonQuery()
                     ' The row is removed from the grid only after its database delete has run.
-                    DataGridView2.Rows.Remove(SelectDgr)
+                    CType(SelectDgr.DataBoundItem, DataRowView).Delete()
                     myCmd1.Dispose()
 
                 End If

@@ -99,6 +99,28 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ADeletedMiddleItemLeavesTheListTheTableAndThePreview()
+        Run(Sub()
+                Execute("insert into 项目收费字典(项目ID,项目名称,零售价) values('1','阿莫西林胶囊',12.5),('2','维生素C片',3),('3','布洛芬片',8)")
+                Dim main As Formadmin = LoggedIn()
+                main.ypToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Dim dict As Formxiangmuzd = App.Formxiangmuzd
+                Key(dict, Keys.F2)
+                dict.DataGridView1.CurrentCell = dict.DataGridView1(2, 1)
+                Key(dict, Keys.F5)
+
+                Dim remaining = {"阿莫西林胶囊", "布洛芬片"}
+                Assert.Equal(remaining, dict.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value))
+                Assert.Equal(remaining, Query("select 项目名称 from 项目收费字典 order by ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                Dim printed As IEnumerable(Of Object) = Nothing
+                OnDialog = Sub(preview) printed = DirectCast(preview, Formxiangmuzdprint).ReportViewer1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("项目名称").Value).ToList()
+                Key(dict, Keys.F6)
+                Assert.Equal(remaining, printed)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnEditedPriceReachesTheChargingLookupAndAnEmptyNameIsRefused()
         Run(Sub()
                 Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限,管理员) values('7','西药','阿莫西林胶囊','AMX','盒装','盒','甲药厂',12.5,10,'admin')")
