@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' The patient list (患者信息), opened from the button beside 姓名 on 划价收费: add through
-''' Formxingmingsettj, delete here.
+''' Formxingmingsettj, delete here, and a double-click or Enter on a row hands its 姓名 back.
 ''' </summary>
 Public Class Formxingmingset
     Dim Conn As OleDbConnection
@@ -49,6 +49,20 @@ Public Class Formxingmingset
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
+    End Sub
+
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex >= 0 Then Pick()
+    End Sub
+
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1.CurrentRow IsNot Nothing Then Pick()
+    End Sub
+
+    Private Sub Pick()
+        Formhuajiasf.TextBox1.Text = DataGridView1.CurrentRow.Cells(0).Value
+        Me.Close()
+        Formhuajiasf.TextBox1.Focus()
     End Sub
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint

@@ -189,4 +189,18 @@ Public Class ChargingTests
                 Assert.Equal(0, list.DataGridView1.RowCount)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub APickedPatientNamesTheTicket()
+        Run(Sub()
+                Execute("insert into 患者信息(姓名,助记码) values('王五','WW'),('赵六','ZL')")
+                Dim form = Opened()
+                form.Button5.PerformClick()
+                Dim list = App.Formxingmingset
+                list.DataGridView1.CurrentCell = list.DataGridView1(0, 1)
+                Press(list.DataGridView1, Keys.Enter)
+                Assert.Equal("赵六", form.TextBox1.Text)
+                Assert.False(list.Visible)
+            End Sub)
+    End Sub
 End Class
