@@ -220,7 +220,7 @@ Public Class Formadmin
     End Sub
     ''' <summary>
     ''' Opens the same screen as the matching menu item. F2 to F6 reach this handler and the next
-    ''' four through ProcessCmdKey.
+    ''' four through ProcessCmdKey, but only while the button is enabled.
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Formhuajiasf.MdiParent = Me
@@ -273,15 +273,15 @@ Public Class Formadmin
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F2
-                ToolStripButton1_Click(Nothing, Nothing)
+                If ToolStripButton1.Enabled Then ToolStripButton1_Click(Nothing, Nothing)
             Case Keys.F3
-                ToolStripButton2_Click(Nothing, Nothing)
+                If ToolStripButton2.Enabled Then ToolStripButton2_Click(Nothing, Nothing)
             Case Keys.F4
-                ToolStripButton3_Click(Nothing, Nothing)
+                If ToolStripButton3.Enabled Then ToolStripButton3_Click(Nothing, Nothing)
             Case Keys.F5
-                ToolStripButton4_Click(Nothing, Nothing)
+                If ToolStripButton4.Enabled Then ToolStripButton4_Click(Nothing, Nothing)
             Case Keys.F6
-                ToolStripButton5_Click(Nothing, Nothing)
+                If ToolStripButton5.Enabled Then ToolStripButton5_Click(Nothing, Nothing)
         End Select
     End Function
 

@@ -7,6 +7,7 @@ Public Class Formyonghu
     Dim Database = "Data Source=" & Application.StartupPath & "\database\menzhen.accdb;Jet OLEDB:Database password=YOUR_DB_PASSWORD"
 
     Private Sub Formyonghu_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Formyonghuxg.Close()
         Conn.Close()
     End Sub
 

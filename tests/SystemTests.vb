@@ -92,6 +92,17 @@ Public Class SystemTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheUserListClosesItsEditWindow()
+        Run(Sub()
+                Dim form As Formyonghu = OpenUsers(LoggedIn())
+                form.Button3.PerformClick()
+                Dim change As Formyonghuxg = App.Formyonghuxg
+                Key(form, Keys.Escape)
+                Assert.False(change.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PermissionsTakeEffectAtTheNextLogin()
         Run(Sub()
                 Execute("insert into 用户管理(Name,Password) values('user1',?)", Hash111111)
@@ -104,6 +115,7 @@ Public Class SystemTests
                 form.CheckBox1.Checked = False
                 form.CheckBox4.Checked = False
                 form.Button1.PerformClick()
+                form.Close()
 
                 Assert.Equal({0, 1, 1, 0, 1}, Query("select 门诊收费,药品信息,统计报表,基本设置,系统管理 from 用户管理 where Name='user1'").Rows(0).ItemArray.Select(Function(v) CInt(v)))
                 Assert.True(main.mzsfToolStripMenuItem.Enabled AndAlso main.jbszToolStripMenuItem.Enabled)
@@ -113,6 +125,10 @@ Public Class SystemTests
                 Dim buttons = {main.ToolStripButton1, main.ToolStripButton2, main.ToolStripButton3, main.ToolStripButton4, main.ToolStripButton5}
                 Assert.Equal({False, True, True, False, True}, menus.Select(Function(m) m.Enabled))
                 Assert.Equal({False, False, False, True, True}, buttons.Select(Function(b) b.Enabled))
+                For Each key As Keys In {Keys.F2, Keys.F3, Keys.F4, Keys.F5, Keys.F6}
+                    Desk.Key(main, key)
+                Next
+                Assert.Equal({"Formyprk", "Formypyj"}, main.MdiChildren.Select(Function(f) f.Name).OrderBy(Function(n) n))
 
                 LoggedIn()
                 Assert.True(menus.All(Function(m) m.Enabled) AndAlso buttons.All(Function(b) b.Enabled))
