@@ -145,7 +145,7 @@ Public Class Formgongyingsettj
     End Function
 
 
-    Public Function getpychar(ByVal as_char As String) As String
+    Public Shared Function getpychar(ByVal as_char As String) As String
         Dim uni As Object
         ' For a double-byte character Asc can return a negative code. Adding 65536 gives the
         ' unsigned two-byte value that the ranges below test. An ASCII "A" (65) becomes 65601,

@@ -92,41 +92,10 @@ Public Class Formxiangmuzdtj
         shuruzfc = TextBox1.Text.ToString
         pychar = ""
         For mzwz = 1 To Len(shuruzfc)
-            pychar = pychar & getpychar(Mid(shuruzfc, mzwz, 1))
+            pychar = pychar & Formgongyingsettj.getpychar(Mid(shuruzfc, mzwz, 1))
         Next
         TextBox2.Text = pychar
         Return 0
-    End Function
-
-    Public Shared Function getpychar(ByVal as_char As String) As String
-        Dim uni As Object
-        ' Asc gives the GB2312 code under a zh_CN locale; a double-byte character comes back
-        ' negative, so 65536 is added.
-        uni = 65536 + Asc(as_char)
-        If uni >= 45217 And uni <= 45252 Then Return "A"
-        If uni >= 45253 And uni <= 45760 Then Return "B"
-        If uni >= 45761 And uni <= 46317 Then Return "C"
-        If uni >= 46318 And uni <= 46825 Then Return "D"
-        If uni >= 46826 And uni <= 47009 Then Return "E"
-        If uni >= 47010 And uni <= 47296 Then Return "F"
-        If uni >= 47297 And uni <= 47613 Then Return "G"
-        If uni >= 47614 And uni <= 48118 Then Return "H"
-        If uni >= 48119 And uni <= 49061 Then Return "J"
-        If uni >= 49062 And uni <= 49323 Then Return "K"
-        If uni >= 49324 And uni <= 49895 Then Return "L"
-        If uni >= 49896 And uni <= 50370 Then Return "M"
-        If uni >= 50371 And uni <= 50613 Then Return "N"
-        If uni >= 50614 And uni <= 50621 Then Return "O"
-        If uni >= 50622 And uni <= 50905 Then Return "P"
-        If uni >= 50906 And uni <= 51386 Then Return "Q"
-        If uni >= 51387 And uni <= 51445 Then Return "R"
-        If uni >= 51446 And uni <= 52217 Then Return "S"
-        If uni >= 52218 And uni <= 52697 Then Return "T"
-        If uni >= 52698 And uni <= 52979 Then Return "W"
-        If uni >= 52980 And uni <= 53688 Then Return "X"
-        If uni >= 53689 And uni <= 54480 Then Return "Y"
-        If uni >= 54481 And uni <= 62289 Then Return "Z"
-        Return as_char
     End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

@@ -88,7 +88,7 @@ Public Class Formxiangmuzdxg
         shuruzfc = TextBox1.Text.ToString
         pychar = ""
         For mzwz = 1 To Len(shuruzfc)
-            pychar = pychar & Formxiangmuzdtj.getpychar(Mid(shuruzfc, mzwz, 1))
+            pychar = pychar & Formgongyingsettj.getpychar(Mid(shuruzfc, mzwz, 1))
         Next
         TextBox2.Text = pychar
         Return 0
