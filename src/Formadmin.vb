@@ -267,8 +267,8 @@ Public Class Formadmin
 
     ''' <summary>
     ''' F2 to F6 match the toolbar captions and call the button handlers with Nothing for sender and
-    ''' e, so those handlers must not read either argument. The function returns its default False
-    ''' for every key, F2 to F6 included, so no key is marked as handled here.
+    ''' e, so those handlers must not read either argument. F2 to F6 are handled here; any other key
+    ''' goes on to normal processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Select Case keyData
@@ -282,7 +282,10 @@ Public Class Formadmin
                 If ToolStripButton4.Enabled Then ToolStripButton4_Click(Nothing, Nothing)
             Case Keys.F6
                 If ToolStripButton5.Enabled Then ToolStripButton5_Click(Nothing, Nothing)
+            Case Else
+                Return MyBase.ProcessCmdKey(msg, keyData)
         End Select
+        Return True
     End Function
 
     Private Sub updataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updataToolStripMenuItem.Click

@@ -291,8 +291,8 @@ Public Class Formcaigoujh
 
         ' Converting to Integer rounds to a whole number using banker's rounding. For example, 2.5
         ' becomes 2 and 3.5 becomes 4.
-        Dim a As Integer = DataGridView1.Item(8, x1).Value & "" '数量
-        Dim b As Double = DataGridView1.Item(0, x1).Value & ""
+        Dim a As Integer = Val(DataGridView1.Item(8, x1).Value & "") '数量
+        Dim b As Double = Val(DataGridView1.Item(0, x1).Value & "")
         If a <> 0 Then
             Dim sqlm As String = "update 采购计划 set [数量]='" & a & " ' where ID=val('" & b & "')"
             Dim m As New OleDbCommand(sqlm, Conn)
@@ -368,7 +368,7 @@ Public Class Formcaigoujh
     ''' corner. Row index 0 shows "1".
     ''' </summary>
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim brush As Object = New SolidBrush(Color.Black)
+        Dim brush As Object = Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

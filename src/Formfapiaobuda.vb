@@ -217,6 +217,7 @@ Public Class Formfapiaobuda
                 Cmd2Gcmdupdate.ExecuteNonQuery()
                 Cmd2Gcmdupdate.Dispose()
             End While
+            dr2radd.Close()
 
             ' Sums the item lines into one row for each distinct combination of the grouped
             ' columns. Rows of one receipt that differ in, say, 项目类型 become separate summary rows.
@@ -253,7 +254,7 @@ Public Class Formfapiaobuda
     ''' Draws a 1-based row number in the row header, offset 10 by 4 pixels. Row index 0 shows "1".
     ''' </summary>
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
+        Dim b As Object = System.Drawing.Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 
@@ -261,7 +262,7 @@ Public Class Formfapiaobuda
     ''' Same 1-based row numbering as DataGridView1.
     ''' </summary>
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
-        Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
+        Dim b As Object = System.Drawing.Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 
@@ -269,7 +270,7 @@ Public Class Formfapiaobuda
     ''' Same 1-based row numbering as DataGridView1.
     ''' </summary>
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
-        Dim b As Object = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
+        Dim b As Object = System.Drawing.Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
     End Sub
 

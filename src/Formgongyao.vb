@@ -71,7 +71,7 @@ Public Class Formgongyao
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         ' Row index is zero-based, so the first row is numbered 1.
         Dim idx As String = System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture)
-        Dim b As New SolidBrush(Color.Black)
+        Dim b As Brush = Brushes.Black
         e.Graphics.DrawString(idx, sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

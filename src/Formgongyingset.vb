@@ -91,7 +91,7 @@ Public Class Formgongyingset
     '在数据表格中显示序号
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         Dim b As Object
-        b = New SolidBrush(Color.Black)
+        b = Brushes.Black
         ' RowIndex is zero-based, so the first row is drawn as 1. The text sits 10 and 4 pixels
         ' inside the row, within the 40-pixel row header.
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)

@@ -173,7 +173,7 @@ Public Class Formgongyingsettj
         If uni >= 52698 And uni <= 52979 Then Return "W"
         If uni >= 52980 And uni <= 53688 Then Return "X"
         If uni >= 53689 And uni <= 54480 Then Return "Y"
-        If uni >= 54481 And uni <= 62289 Then Return "Z"
+        If uni >= 54481 And uni <= 55289 Then Return "Z"
         ' Characters outside every range, such as digits, Latin letters and punctuation, are
         ' copied into the mnemonic as they are. No range yields I, U or V.
         Return as_char

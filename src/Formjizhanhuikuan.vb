@@ -19,9 +19,12 @@ Public Class Formjizhanhuikuan
                 Me.Close()
         End Select
     End Function
+    Private Sub Formjizhanhuikuan_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+    End Sub
     Private Sub Formjizhanhuikuan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This one connection is opened here and stays open for the life of the form. Every later
-        ' command in this class runs on it.
+        ' This one connection is opened here and stays open for the life of the form, until
+        ' FormClosed. Every later command in this class runs on it.
         Conn = New OleDbConnection(Provider & ";" & Database)
         Conn.Open()
         DateTimePicker2.Value = Now
@@ -285,10 +288,11 @@ Public Class Formjizhanhuikuan
             DataGridView3.Columns(7).Visible = False
             DataGridView3.Columns(5).DefaultCellStyle.Format = "N2"
         End If
-        ' The cash fields are cleared so the next ticket starts with no amount carried over.
+        ' The cash fields are cleared so the next ticket starts with no amount carried over. The
+        ' amount due is the next ticket's, set when the reload selected it, or empty when none is left.
         ComboBox1.Text = ""
         TextBox2.Text = ""
-        TextBox1.Text = ""
+        If DataGridView2.CurrentRow Is Nothing Then TextBox1.Text = ""
     End Sub
 
 
@@ -298,7 +302,7 @@ Public Class Formjizhanhuikuan
 
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
         Dim brush As Object
-        brush = New SolidBrush(Color.Black)
+        brush = Brushes.Black
         ' Draws the 1-based row number inside the 40-pixel row header, offset 10 right and 4 down
         ' from the row's corner.
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
@@ -306,7 +310,7 @@ Public Class Formjizhanhuikuan
 
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
         Dim brush As Object
-        brush = New SolidBrush(Color.Black)
+        brush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

@@ -59,7 +59,7 @@ Public Class Formkeshihzzjm
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         '设置序号
-        Dim brush As System.Drawing.SolidBrush = New SolidBrush(Color.Black)
+        Dim brush As System.Drawing.Brush = Brushes.Black
         ' RowIndex is zero-based, so the first row shows 1.
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub

@@ -53,7 +53,7 @@ Public Class Formlb
         Dim dsb As New DataSet()
 
         With tmb.ColumnMappings
-            .Add(" 类别", "退库类型")
+            .Add("类别", "退库类型")
             .Add("ID", "ID")
         End With
 
@@ -68,6 +68,7 @@ Public Class Formlb
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim cmd6 As New OleDbCommand()
         Formyptk.ComboBox1.Items.Remove(Formyptk.ComboBox1.Text)
         cmd6.CommandText = "DELETE * from 类别 where ID= val(?)"
@@ -85,6 +86,7 @@ Public Class Formlb
         While ra.Read()
             Formyptk.ComboBox1.Items.Add(ra("类别"))
         End While
+        ra.Close()
         ca.Dispose()
     End Sub
 
@@ -109,7 +111,7 @@ Public Class Formlb
     ''' row's top-left corner.
     ''' </summary>
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim b As New SolidBrush(Color.Black)
+        Dim b As Brush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 End Class

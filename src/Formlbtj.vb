@@ -74,7 +74,7 @@ Public Class Formlbtj
             Dim ds As New DataSet
             With Map.ColumnMappings
 
-                .Add(" 类别", "退库类别")
+                .Add("类别", "退库类别")
                 .Add("ID", "ID")
             End With
 

@@ -150,14 +150,14 @@ Public Class Formtuipiao
         Dim a As Integer
         Dim x As Integer
 
-        ' Whole-ticket mode. Every row of each selected ticket gets 退票=1 and login=0, which drops
+        ' Whole-ticket mode. Every row of the current ticket gets 退票=1 and login=0, which drops
         ' it from the login=1 lists.
         If Me.CheckBox1.Checked = True Then
             If Me.DataGridView3.RowCount <> 0 Then
                 Dim g As MsgBoxResult = MsgBox("确认要退款?", MsgBoxStyle.OkCancel, "退款")
                 If g = MsgBoxResult.Ok Then
                     For Each row As DataGridViewRow In Me.DataGridView2.SelectedRows
-                        If row.IsNewRow = False Then '**更新扣除数据**
+                        If row.IsNewRow = False And row Is Me.DataGridView2.CurrentRow Then '**更新扣除数据**
                             Dim strTui As String = "update 划价收费 set 退票=1,login=0 where 票号= ?"
                             Dim cmddTui As New OleDb.OleDbCommand(strTui, Conn)
                             cmddTui.Parameters.AddWithValue("?", row.Cells(0).Value & "")
@@ -173,8 +173,8 @@ Public Class Formtuipiao
                 ' has any.
                 Ca.CommandText = "select count(票号) from 划价收费 where 票号=?"
                 Ca.Connection = Conn
-                ' From here on only DataGridView2's current row is handled, even if several
-                ' tickets were selected above.
+                ' From here on only DataGridView2's current row is handled, the one ticket
+                ' flagged above even if several were selected.
                 Ca.Parameters.AddWithValue("?", Me.DataGridView2.CurrentRow.Cells(0).Value & "")
                 Dim aqj As Double = Ca.ExecuteScalar()
                 If aqj > 0 Then
@@ -217,6 +217,7 @@ Public Class Formtuipiao
                             cmdk.ExecuteNonQuery()
                             cmdk.Dispose()
                         End While
+                        drzo.Close()
                         '**更新划价数据**
                         Dim str As String = "update 划价收费 set 退款数量='" & sl & "',退款金额='" & je & "'" & "  where ID=val(?)" & " and 票号=?"
                         Dim cmdd As New OleDb.OleDbCommand(str, Conn)
@@ -225,6 +226,7 @@ Public Class Formtuipiao
                         cmdd.ExecuteNonQuery()
                         cmdd.Dispose()
                     End While
+                    drz.Close()
 
                 End If
                 End If
@@ -262,15 +264,16 @@ Public Class Formtuipiao
 
                 If aqj > 0 Then
                     ' Reads 退款数量 as stored in the table, which CellEndEdit writes on each cell
-                    ' edit. Every row of the ticket is read, and rows whose 退款数量 is 0 add 0 to
-                    ' stock.
+                    ' edit. Every row of the ticket is read, but only the rows selected for this
+                    ' refund add their 退款数量 to stock; the others, refunded earlier or not at all,
+                    ' add 0.
                     Dim stt As String = "Select 退款数量,有效日期,项目ID,批号,零售价,ID From 划价收费 where 票号=?"
                     Dim cmds As New OleDb.OleDbCommand(stt, Conn)
                     cmds.Parameters.AddWithValue("?", Me.DataGridView2.CurrentRow.Cells(0).Value & "")
                     Dim drz As OleDb.OleDbDataReader = cmds.ExecuteReader
                     While drz.Read
                         Dim rq As String = drz(1) & ""
-                        Dim sl As Integer = drz(0) & ""
+                        Dim sl As Integer = If(DataGridView3.SelectedRows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(0).Value & "" = drz(5) & ""), Val(drz(0) & ""), 0)
                         Dim xm_ID As String = drz(2) & ""
                         Dim ph As String = drz(3) & ""
                         Dim je As String = drz(4) * drz(0)
@@ -297,6 +300,7 @@ Public Class Formtuipiao
                             cmdkc.ExecuteNonQuery()
                             cmdkc.Dispose()
                         End While
+                        drzs.Close()
                         '**更新数据**
                         Dim stb As String = "update 划价收费 set 退款金额='" & je & "'  where ID=val(?) and 票号=?"
                         Dim cmdb As New OleDb.OleDbCommand(stb, Conn)
@@ -307,6 +311,7 @@ Public Class Formtuipiao
                         cmdb.Dispose()
 
                     End While
+                    drz.Close()
                 End If
 
                 Dim Cb As New OleDb.OleDbCommand
@@ -369,6 +374,7 @@ Public Class Formtuipiao
                             cmdddt.Dispose()
                         End If
                     End While
+                    drx.Close()
                 End If
                 End If
             End If
@@ -584,7 +590,7 @@ Public Class Formtuipiao
 #End Region
 #Region "数据行号"
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim brush = New SolidBrush(Color.Black)
+        Dim brush = Brushes.Black
         ' Draws the 1-based row number in the row header, 10 px right of and 4 px below the row's
         ' corner.
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
@@ -592,7 +598,7 @@ Public Class Formtuipiao
     End Sub
 
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
-        Dim brush = New SolidBrush(Color.Black)
+        Dim brush = Brushes.Black
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
         sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
@@ -613,6 +619,7 @@ Public Class Formtuipiao
             MsgBox("请重新确认退款数量", MsgBoxStyle.OkOnly, "操作提示")
             Me.DataGridView3.Item(8, x1).Value = 0
             tsl = 0
+            Me.Label5.Text = "0.00"
         End If
         If tsl <> 0 Then
             ' Saved at once by ID, so the refund button later reads these values from the table
@@ -632,7 +639,7 @@ Public Class Formtuipiao
     End Sub
 
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
-        Dim brush = New SolidBrush(Color.Black)
+        Dim brush = Brushes.Black
         e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), _
         sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub

@@ -86,7 +86,7 @@ Public Class Formxiangmulxset
     Private Sub DataGridView1_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         ' RowIndex is zero-based, so the first row is labelled 1. The number is drawn 10 px right
         ' and 4 px down inside the row header.
-        Dim brush = New SolidBrush(Black)
+        Dim brush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), _
         sender.Font, brush, CSng(e.RowBounds.Location.X + 10), _
         CSng(e.RowBounds.Location.Y + 4))

@@ -91,12 +91,12 @@ Public Class Formxiangmuzd
             Formxiangmuzdxg.Label9.Text = DataGridView1.SelectedRows(0).Cells(0).Value
             Formxiangmuzdxg.ComboBox1.Text = DataGridView1.SelectedRows(0).Cells(1).Value
             Formxiangmuzdxg.TextBox1.Text = DataGridView1.SelectedRows(0).Cells(2).Value
-            Formxiangmuzdxg.TextBox2.Text = DataGridView1.SelectedRows(0).Cells(3).Value
-            Formxiangmuzdxg.TextBox3.Text = DataGridView1.SelectedRows(0).Cells(4).Value
-            Formxiangmuzdxg.ComboBox2.Text = DataGridView1.SelectedRows(0).Cells(5).Value
-            Formxiangmuzdxg.TextBox4.Text = DataGridView1.SelectedRows(0).Cells(6).Value
+            Formxiangmuzdxg.TextBox2.Text = DataGridView1.SelectedRows(0).Cells(3).Value & ""
+            Formxiangmuzdxg.TextBox3.Text = DataGridView1.SelectedRows(0).Cells(4).Value & ""
+            Formxiangmuzdxg.ComboBox2.Text = DataGridView1.SelectedRows(0).Cells(5).Value & ""
+            Formxiangmuzdxg.TextBox4.Text = DataGridView1.SelectedRows(0).Cells(6).Value & ""
             Formxiangmuzdxg.TextBox5.Text = DataGridView1.SelectedRows(0).Cells(7).Value
-            Formxiangmuzdxg.TextBox6.Text = DataGridView1.SelectedRows(0).Cells(8).Value
+            Formxiangmuzdxg.TextBox6.Text = DataGridView1.SelectedRows(0).Cells(8).Value & ""
             ' x1 keeps the grid index of the current row for other forms to read.
             x1 = DataGridView1.CurrentCell.RowIndex
         End If
@@ -169,6 +169,7 @@ Public Class Formxiangmuzd
             ' SaveCopyAs writes the workbook to the chosen path. DisplayAlerts is False, so Excel
             ' shows no prompts.
             xls.Workbooks(1).SaveCopyAs(xlsfile)
+            xls.Quit()
             ProgressBar1.Visible = False
             MsgBox("你已成功将数据导出到Excel文件", 64, "信息")
         End If
@@ -187,7 +188,7 @@ Public Class Formxiangmuzd
 
         '填充行号,主要是下面这段主要代码
 
-        Dim brush As New SolidBrush(Color.Black)
+        Dim brush As Brush = Brushes.Black
         ' Draws a 1-based row number in the row header, offset 10 px right and 4 px down from the
         ' row's corner.
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)

@@ -72,13 +72,13 @@ Public Class Formxiangmuzjm
             If DataGridView1.RowCount <> 0 Then
                 Formyprk.Label17.Text = DataGridView1.CurrentRow.Cells(1).Value
                 Formyprk.TextBox2.Text = DataGridView1.CurrentRow.Cells(2).Value
-                Formyprk.Label18.Text = DataGridView1.CurrentRow.Cells(3).Value
-                Formyprk.TextBox4.Text = DataGridView1.CurrentRow.Cells(4).Value
-                Formyprk.TextBox5.Text = DataGridView1.CurrentRow.Cells(5).Value
-                Formyprk.ComboBox1.Text = DataGridView1.CurrentRow.Cells(6).Value
+                Formyprk.Label18.Text = DataGridView1.CurrentRow.Cells(3).Value & ""
+                Formyprk.TextBox4.Text = DataGridView1.CurrentRow.Cells(4).Value & ""
+                Formyprk.TextBox5.Text = DataGridView1.CurrentRow.Cells(5).Value & ""
+                Formyprk.ComboBox1.Text = DataGridView1.CurrentRow.Cells(6).Value & ""
                 Formyprk.TextBox7.Text = DataGridView1.CurrentRow.Cells(7).Value
                 Formyprk.Label15.Text = DataGridView1.CurrentRow.Cells(0).Value
-                Formyprk.Label16.Text = DataGridView1.CurrentRow.Cells(8).Value
+                Formyprk.Label16.Text = DataGridView1.CurrentRow.Cells(8).Value & ""
                 Me.Close()
                 Formyprk.TextBox3.Focus()
             End If
@@ -87,7 +87,7 @@ Public Class Formxiangmuzjm
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         ' Draws a 1-based row number in the row header: RowIndex 0 shows "1".
-        Dim linebrush = New SolidBrush(Color.Black)
+        Dim linebrush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, linebrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

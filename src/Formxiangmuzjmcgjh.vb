@@ -11,6 +11,10 @@ Public Class Formxiangmuzjmcgjh
     Dim Cmd As OleDbCommand, Rd As OleDbDataReader
     Dim Sql As String
 
+    Private Sub Formxiangmuzjmcgjh_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conn.Close()
+    End Sub
+
     ''' <summary>
     ''' Conn opens before TextBox1 is set, because setting it raises TextChanged, which queries
     ''' through Conn.
@@ -64,9 +68,9 @@ Public Class Formxiangmuzjmcgjh
                 ' Writes the name into Formcaigoujh.TextBox1, the same box this dialog reads its
                 ' search text from on Load.
                 Formcaigoujh.TextBox1.Text = DataGridView1.CurrentRow.Cells(1).Value
-                Formcaigoujh.TextBox2.Text = DataGridView1.CurrentRow.Cells(3).Value
-                Formcaigoujh.ComboBox1.Text = DataGridView1.CurrentRow.Cells(4).Value
-                Formcaigoujh.TextBox3.Text = DataGridView1.CurrentRow.Cells(2).Value
+                Formcaigoujh.TextBox2.Text = DataGridView1.CurrentRow.Cells(3).Value & ""
+                Formcaigoujh.ComboBox1.Text = DataGridView1.CurrentRow.Cells(4).Value & ""
+                Formcaigoujh.TextBox3.Text = DataGridView1.CurrentRow.Cells(2).Value & ""
 
                 ' Counting first means an item with no posted stock-in (过账=1) shows 0.00 rather
                 ' than leaving TextBox5 unchanged.
@@ -101,7 +105,7 @@ Public Class Formxiangmuzjmcgjh
     End Sub
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim linebrush = New SolidBrush(Color.Black)
+        Dim linebrush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, linebrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

@@ -78,9 +78,9 @@ Public Class Formxiangmuzjmtj
         If e.KeyCode = Keys.Enter Then
             If DataGridView1.RowCount <> 0 Then
                 Formyptj.TextBox1.Text = DataGridView1.CurrentRow.Cells(1).Value
-                Formyptj.TextBox2.Text = DataGridView1.CurrentRow.Cells(3).Value
-                Formyptj.ComboBox1.Text = DataGridView1.CurrentRow.Cells(4).Value
-                Formyptj.TextBox4.Text = DataGridView1.CurrentRow.Cells(2).Value
+                Formyptj.TextBox2.Text = DataGridView1.CurrentRow.Cells(3).Value & ""
+                Formyptj.ComboBox1.Text = DataGridView1.CurrentRow.Cells(4).Value & ""
+                Formyptj.TextBox4.Text = DataGridView1.CurrentRow.Cells(2).Value & ""
                 Formyptj.TextBox5.Text = DataGridView1.CurrentRow.Cells(5).Value
                 Formyptj.Label14.Text = DataGridView1.CurrentRow.Cells(0).Value
                 '--------------------------------基于入库单的项目信息录入-----------------------------------------
@@ -118,7 +118,7 @@ Public Class Formxiangmuzjmtj
     End Sub
     Private Sub DataGridView1_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         With Me.DataGridView1
-            Dim brush As Brush = New SolidBrush(Color.Black)
+            Dim brush As Brush = Brushes.Black
             ' Draws a 1-based row number in the row header, e.g. RowIndex 0 shows "1".
             e.Graphics.DrawString(System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
         End With

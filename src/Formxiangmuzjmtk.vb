@@ -86,10 +86,10 @@ Public Class Formxiangmuzjmtk
                 ' Copies name, unit, stock quantity, batch number and expiry date by SELECT index,
                 ' so reordering the SELECT list breaks this mapping.
                 Formyptk.TextBox1.Text = DataGridView1.CurrentRow.Cells(3).Value
-                Formyptk.ComboBox2.Text = DataGridView1.CurrentRow.Cells(8).Value
+                Formyptk.ComboBox2.Text = DataGridView1.CurrentRow.Cells(8).Value & ""
                 Formyptk.TextBox2.Text = DataGridView1.CurrentRow.Cells(9).Value
-                Formyptk.TextBox3.Text = DataGridView1.CurrentRow.Cells(4).Value
-                Formyptk.TextBox4.Text = DataGridView1.CurrentRow.Cells(5).Value
+                Formyptk.TextBox3.Text = DataGridView1.CurrentRow.Cells(4).Value & ""
+                Formyptk.TextBox4.Text = DataGridView1.CurrentRow.Cells(5).Value & ""
 
             End If
             ' Closes on Enter even with no rows, leaving Formyptk's fields unchanged.
@@ -100,7 +100,7 @@ Public Class Formxiangmuzjmtk
     End Sub
     Private Sub DataGridView1_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         With Me.DataGridView1
-            Dim brush As Brush = New SolidBrush(Color.Black)
+            Dim brush As Brush = Brushes.Black
             ' Draws a 1-based row number in the row header, e.g. RowIndex 0 shows "1".
             e.Graphics.DrawString(System.Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
         End With

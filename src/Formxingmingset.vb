@@ -66,7 +66,7 @@ Public Class Formxingmingset
     End Sub
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim b As New System.Drawing.SolidBrush(Color.Black)
+        Dim b As System.Drawing.Brush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 

@@ -48,10 +48,10 @@ Public Class Formxingmingsettj
             Exit Sub
         End If
         Dim cmd20 As New OleDbCommand        ' 如果已经有相同的姓名，提示不能添加
-        ' Matches the untrimmed text exactly, while the empty check above trims, so a name with
-        ' extra spaces counts as new.
+        ' Matches the trimmed text, as the empty check above trims, so a name with extra spaces
+        ' counts as the same name.
         cmd20.CommandText = "select count(姓名) from 患者信息 where 姓名 = ?"
-        cmd20.Parameters.AddWithValue("@姓名", TextBox1.Text)
+        cmd20.Parameters.AddWithValue("@姓名", Trim(TextBox1.Text))
         cmd20.Connection = Conn
         Dim n As Double = cmd20.ExecuteScalar
         If n > 0 Then
@@ -186,7 +186,7 @@ Public Class Formxingmingsettj
             Return "X"
         ElseIf ll_char >= 53689 And ll_char <= 54480 Then
             Return "Y"
-        ElseIf ll_char >= 54481 And ll_char <= 62289 Then
+        ElseIf ll_char >= 54481 And ll_char <= 55289 Then
             Return "Z"
         Else
             Return as_char

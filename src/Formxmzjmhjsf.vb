@@ -128,24 +128,26 @@ Public Class Formxmzjmhjsf
     End Sub
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
-        Dim brush As Object = New SolidBrush(Color.Black)
+        Dim brush As Object = Brushes.Black
         ' This draws a 1-based row number in the row header. Row index 0 shows "1", drawn 10,4
         ' pixels in from the row's top-left.
         e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Sql = "Select 项目ID,供药单位,项目类型,项目名称,批号,有效日期,生产厂家,规格,单位,库存数量 From 库存明细"
+        Sql = "Select 项目ID,供药单位,项目类型,项目名称,批号,有效日期,生产厂家,规格,单位,库存数量 From 库存明细 where 库存数量>0 and 有效日期>?"
         If TextBox1.Text <> "" Then
             ' Prefix match on the typed length. For example, "abc" gives left(助记码,3)='abc'. With
-            ' empty text there is no placeholder, so no parameter is added below.
-            Sql = "Select 项目ID,供药单位,项目类型,项目名称,批号,有效日期,生产厂家,规格,单位,库存数量 From 库存明细 where left(助记码," & Len(TextBox1.Text) & ")=?  and 库存数量>0"
+            ' empty text there is no code placeholder, so only the date parameter is added below.
+            Sql = "Select 项目ID,供药单位,项目类型,项目名称,批号,有效日期,生产厂家,规格,单位,库存数量 From 库存明细 where left(助记码," & Len(TextBox1.Text) & ")=?  and 库存数量>0 and 有效日期>?"
         End If
 
         Cmd = New OleDbCommand(Sql, Conn)
         If TextBox1.Text <> "" Then
             Cmd.Parameters.AddWithValue("?", TextBox1.Text)
         End If
+        ' As at Load, zero-stock and expired batches are left out.
+        Cmd.Parameters.AddWithValue("?", Today)
         Dim daAuthors As New OleDbDataAdapter()
         daAuthors.SelectCommand = Cmd
         '1. 创建 DataTableMapping 对象，可看作是针对单个表的映射

@@ -90,7 +90,7 @@ Public Class Formyishengset
     End Sub
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         '给DataGridView添加行号
-        Dim b As New System.Drawing.SolidBrush(Color.Black)
+        Dim b As System.Drawing.Brush = Brushes.Black
         ' Prints a 1-based row number, so RowIndex 0 shows "1". It is redrawn on every paint, so
         ' numbers close up after a delete.
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)

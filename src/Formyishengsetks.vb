@@ -60,7 +60,7 @@ Public Class Formyishengsetks
 
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         '给DataGridView添加行号
-        Dim b As New System.Drawing.SolidBrush(Color.Black)
+        Dim b As System.Drawing.Brush = Brushes.Black
         ' Shows 1-based row numbers, e.g. RowIndex 0 prints "1".
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
 

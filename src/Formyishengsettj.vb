@@ -194,7 +194,7 @@ Public Class Formyishengsettj
             Return "X"
         ElseIf ai_char >= 53689 And ai_char <= 54480 Then
             Return "Y"
-        ElseIf ai_char >= 54481 And ai_char <= 62289 Then
+        ElseIf ai_char >= 54481 And ai_char <= 55289 Then
             Return "Z"
         Else
             ' Anything outside every range, such as a digit or Latin letter, is kept as it is.

@@ -76,6 +76,7 @@ Public Class Formyonghuxg
         CMD2.Parameters.AddWithValue("@Name", TextBox1.Text)
         Dim Temp As Double = CDbl(CMD2.ExecuteScalar)
         If Temp <= 0 Then
+            dr.Close()
             MsgBox("用户名" & TextBox1.Text & " 已经不存在", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Focus()
             TextBox1.Clear()
@@ -96,6 +97,7 @@ Public Class Formyonghuxg
                 CMD3.ExecuteNonQuery()
                 CMD3.Dispose()
             Else
+                dr.Close()
                 MsgBox("输入的原密码不正确")
                 TextBox2.Focus()
                 TextBox2.Clear()
@@ -104,6 +106,7 @@ Public Class Formyonghuxg
                 Exit Sub
             End If
         End While
+        dr.Close()
         cmd.Dispose()
         '加载用户表格
         Dim CMD1 As OleDbCommand

@@ -46,6 +46,7 @@ Public Class Formyptk
         While dataReader.Read()
             ComboBox1.Items.Add(dataReader.Item("类别"))
         End While
+        dataReader.Close()
         command.Dispose()
         ComboBox1.Text = ""
 
@@ -106,8 +107,8 @@ Public Class Formyptk
     End Sub
 
     ''' <summary>
-    ''' There is no Return, so the function yields False and the key still goes on to normal
-    ''' processing after this runs.
+    ''' F2 and Esc are handled here and go no further; any other key goes on to normal
+    ''' processing.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
@@ -126,7 +127,10 @@ Public Class Formyptk
                 commandmddl.Dispose()
                 '关闭窗口
                 Me.Close()
+            Case Else
+                Return MyBase.ProcessCmdKey(msg, keyData)
         End Select
+        Return True
     End Function
 
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
@@ -188,7 +192,7 @@ Public Class Formyptk
 
 
         Dim porw As Object    'object类型，新建一个实例对象porw
-        porw = New SolidBrush(Color.Black)    '定义刷子所用颜色
+        porw = Brushes.Black    '定义刷子所用颜色
         ' This draws the 1-based row number in the row header, inset 10 px right and 4 px down.
         ' Row index 0 shows as "1".
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, porw, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)

@@ -150,6 +150,7 @@ Public Class Formyucundanju
                 Formhuajiasf.TextBox10.Text = dbread7.Item(6)
                 Formhuajiasf.ComboBox4.Text = dbread7.Item(7)
             End If
+            dbread7.Close()
             Dim Sqlstatement1 As String = "Select ID,票号,项目ID,项目名称,规格,单位,零售价,数量,合计金额 From 收费划价 where 票号=? ORDER BY ID DESC"
             Dim myCommand1 As New OleDb.OleDbCommand(Sqlstatement1, Conn)
             myCommand1.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value.ToString())

@@ -18,6 +18,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Return Workbooks.Active.Cells
             End Get
         End Property
+
+        ''' <summary>Ends the application: its workbooks are let go, unsaved.</summary>
+        Public Sub Quit()
+            Workbooks.Close()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -29,6 +34,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
             Books.Add(Active)
             Return Active
         End Function
+
+        Friend Sub Close()
+            Books.Clear()
+            Active = Nothing
+        End Sub
 
         ''' <summary>1-based, as in Excel.</summary>
         Default Public ReadOnly Property Item(ByVal index As Integer) As Workbook

@@ -5,7 +5,7 @@ Public Class DrugTests
 
     Private Shared Sub Seed()
         Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限) values('YP001','西药','阿莫西林胶囊','amxl','0.25g×24','盒','甲药厂',12.5,10)")
-        Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限) values('YP002','西药','维生素C片','wsc','0.1g×100','瓶','乙药厂',3,5)")
+        Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限) values('YP002','西药','维生素C片','wsc',NULL,'瓶',NULL,3,5)")
         Execute("insert into 供药单位(编号,名称,助记码) values('001','甲医药公司','jyy')")
     End Sub
 
@@ -158,6 +158,11 @@ Public Class DrugTests
                              Query("select 调价日期,项目名称,规格,单位,库存数量,生产厂家,调价前,调价后,盈亏金额,管理员 from 药品调价").Rows(0).ItemArray)
                 Assert.Equal(12.5D, Scalar("select 零售价 from 药品入库"))
                 Assert.Equal("", form.TextBox1.Text)
+
+                form.TextBox1.Text = "ws"
+                Press(form.TextBox1, Keys.Enter)
+                Press(App.Formxiangmuzjmtj.DataGridView1, Keys.Enter)
+                Assert.Equal({"维生素C片", "", ""}, {form.TextBox1.Text, form.TextBox2.Text, form.TextBox4.Text})
             End Sub)
     End Sub
 

@@ -62,6 +62,33 @@ Public Class RefundTests
                 Assert.Equal(0, Scalar("select 退票 from 划价收费 where 项目ID='YP002'"))
                 Assert.Equal(1, Scalar("select count(*) from 划价收费 where login=1 and 票号='T1' and 项目ID='YP001'"))
                 Assert.Equal(1, receipt)
+
+                ' A second item refund on the ticket puts back only its own quantity.
+                row = ItemRow(form, "维生素C片")
+                Edit(form.DataGridView3, 8, row, "1")
+                form.DataGridView3.ClearSelection()
+                form.DataGridView3.Rows(row).Selected = True
+                form.Button2.PerformClick()
+                Assert.Equal(99, StockOf("YP001"))
+                Assert.Equal(48, StockOf("YP002"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WholeTicketRefundTakesOnlyTheCurrentOfSeveralSelectedTickets()
+        Run(Sub()
+                Seed()
+                Charged("T2", True, Today, VitaminC)
+                Dim form As Formtuipiao = Shown(App.Formtuipiao)
+                For Each ticket As DataGridViewRow In form.DataGridView2.Rows
+                    ticket.Selected = True
+                Next
+                Dim current As String = form.DataGridView2.CurrentRow.Cells(0).Value
+                form.CheckBox1.Checked = True
+                form.Button2.PerformClick()
+
+                Assert.Equal(current, Scalar("select group_concat(distinct 票号) from 划价收费 where 退票=1"))
+                Assert.Equal(0L, Scalar("select count(*) from 划价收费 where 退票=0 and login=0"))
             End Sub)
     End Sub
 

@@ -71,12 +71,13 @@ Public Class ScreenTests
         Run(Sub()
                 Items()
                 Execute("insert into 药品入库(项目ID,项目名称,进货价,过账) values('YP002','维生素C片',2,0)")
+                Execute("update 项目收费字典 set 生产厂家=NULL,规格=NULL where 项目ID='YP002'")
                 LoggedIn()
                 Dim form As Formcaigoujh = Shown(App.Formcaigoujh)
                 form.TextBox1.Text = "wss"
                 Press(form.TextBox1, Keys.Enter)
                 Press(App.Formxiangmuzjmcgjh.DataGridView1, Keys.Enter)
-                Assert.Equal({"维生素C片", "0.00"}, {form.TextBox1.Text, form.TextBox5.Text})
+                Assert.Equal({"维生素C片", "0.00", "", ""}, {form.TextBox1.Text, form.TextBox5.Text, form.TextBox2.Text, form.TextBox3.Text})
                 form.TextBox4.Text = "华东医药"
                 form.Button1.PerformClick()
                 form.TextBox6.Text = "五"
@@ -90,10 +91,13 @@ Public Class ScreenTests
     Public Sub StockReturnTakesABatchAndItsCategory()
         Run(Sub()
                 Stock("YP001", "阿莫西林胶囊", "B01", 98)
+                Stock("YP002", "维生素C片", "C01", 40)
+                Execute("update 库存明细 set 单位=NULL,助记码='WSSCP' where 项目ID='YP002'")
                 LoggedIn()
                 Dim form As Formyptk = Shown(App.Formyptk)
                 form.Button1.PerformClick()
                 Dim categories As Formlb = App.Formlb
+                categories.Button2.PerformClick()
                 For Each name As String In {"过期", "破损"}
                     categories.Button1.PerformClick()
                     App.Formlbtj.TextBox1.Text = name
@@ -111,6 +115,13 @@ Public Class ScreenTests
                 Press(form.TextBox1, Keys.Enter)
                 Press(App.Formxiangmuzjmtk.DataGridView1, Keys.Enter)
                 Assert.Equal({"阿莫西林胶囊", "盒", "98", "B01"}, {form.TextBox1.Text, form.ComboBox2.Text, form.TextBox2.Text, form.TextBox3.Text})
+                form.TextBox1.Text = "wss"
+                Press(form.TextBox1, Keys.Enter)
+                Press(App.Formxiangmuzjmtk.DataGridView1, Keys.Enter)
+                Assert.Equal({"维生素C片", "", "C01"}, {form.TextBox1.Text, form.ComboBox2.Text, form.TextBox3.Text})
+                form.TextBox1.Text = "amx"
+                Press(form.TextBox1, Keys.Enter)
+                Press(App.Formxiangmuzjmtk.DataGridView1, Keys.Enter)
                 form.TextBox5.Text = "3"
                 Press(form.TextBox5, Keys.Enter)
                 Assert.Equal(1, form.DataGridView1.RowCount)

@@ -123,7 +123,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub AnEditedPriceReachesTheChargingLookupAndAnEmptyNameIsRefused()
         Run(Sub()
-                Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限,管理员) values('7','西药','阿莫西林胶囊','AMX','盒装','盒','甲药厂',12.5,10,'admin')")
+                Execute("insert into 项目收费字典(项目ID,项目类型,项目名称,助记码,规格,单位,生产厂家,零售价,库存底限,管理员) values('7','西药','阿莫西林胶囊','AMX',NULL,'盒',NULL,12.5,10,'admin')")
                 Stock("7", "阿莫西林胶囊", "B01", 20)
                 Dim main As Formadmin = LoggedIn()
                 main.ypToolStripMenuItem.PerformClick()
@@ -132,7 +132,7 @@ Public Class SettingsTests
                 dict.TextBox1.Text = "AMX"
                 dict.Button3.PerformClick()
                 Dim edit As Formxiangmuzdxg = App.Formxiangmuzdxg
-                Assert.Equal({"西药", "阿莫西林胶囊", "AMX", "盒", "12.5"}, {edit.ComboBox1.Text, edit.TextBox1.Text, edit.TextBox2.Text, edit.ComboBox2.Text, edit.TextBox5.Text})
+                Assert.Equal({"西药", "阿莫西林胶囊", "AMX", "", "盒", "", "12.5"}, {edit.ComboBox1.Text, edit.TextBox1.Text, edit.TextBox2.Text, edit.TextBox3.Text, edit.ComboBox2.Text, edit.TextBox4.Text, edit.TextBox5.Text})
 
                 edit.TextBox1.Text = ""
                 edit.Button1.PerformClick()
@@ -152,6 +152,14 @@ Public Class SettingsTests
                 Dim lookup As Formxmzjmhjsf = Shown(App.Formxmzjmhjsf)
                 Press(lookup.DataGridView1, Keys.Enter)
                 Assert.Equal("13", App.Formhuajiasf.TextBox7.Text)
+
+                ' Typed or cleared, the search leaves out expired and empty batches, as the first list does.
+                Execute("insert into 库存明细(项目ID,项目名称,批号,有效日期,库存数量,助记码) values('7','阿莫西林胶囊','B00',?,5,'AMX'),('7','阿莫西林胶囊','B02',?,0,'AMX')", Today.AddDays(-1), New Date(2027, 12, 31))
+                lookup = Shown(App.Formxmzjmhjsf)
+                lookup.TextBox1.Text = "AM"
+                Assert.Equal(1, lookup.DataGridView1.RowCount)
+                lookup.TextBox1.Text = ""
+                Assert.Equal(1, lookup.DataGridView1.RowCount)
             End Sub)
     End Sub
 End Class
