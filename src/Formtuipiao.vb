@@ -158,7 +158,7 @@ Public Class Formtuipiao
                 If g = MsgBoxResult.Ok Then
                     For Each row As DataGridViewRow In Me.DataGridView2.SelectedRows
                         If row.IsNewRow = False And row Is Me.DataGridView2.CurrentRow Then '**更新扣除数据**
-                            Dim strTui As String = "update 划价收费 set 退票=1,login=0 where 票号= ?"
+                            Dim strTui As String = "update 划价收费 set login=0 where 票号= ?"
                             Dim cmddTui As New OleDb.OleDbCommand(strTui, Conn)
                             cmddTui.Parameters.AddWithValue("?", row.Cells(0).Value & "")
                             cmddTui.ExecuteNonQuery()
@@ -179,7 +179,7 @@ Public Class Formtuipiao
                 Dim aqj As Double = Ca.ExecuteScalar()
                 If aqj > 0 Then
 
-                    Dim ss As String = "Select 数量,有效日期,项目ID,批号,零售价,ID From 划价收费 where 票号=?"
+                    Dim ss As String = "Select 数量,有效日期,项目ID,批号,零售价,ID,退票,退款数量 From 划价收费 where 票号=?"
                     Dim cdb As New OleDb.OleDbCommand(ss, Conn)
                     cdb.Parameters.AddWithValue("?", Me.DataGridView2.CurrentRow.Cells(0).Value & "")
                     Dim drz As OleDb.OleDbDataReader = cdb.ExecuteReader
@@ -205,8 +205,8 @@ Public Class Formtuipiao
                             Dim s As Integer = drzo(0)
                             ' The returned quantity goes back into the batch matching 有效日期, 项目ID
                             ' and 批号 together. For example, stock 20 plus 3 returned is written as
-                            ' '23'.
-                            Dim knk As String = "update 库存明细 set 库存数量='" & (s + sl) & "'  where 有效日期 like ? and 批号=? and 项目ID=?"
+                            ' '23'. A row refunded earlier by item (退票=1) already put back its 退款数量.
+                            Dim knk As String = "update 库存明细 set 库存数量='" & (s + sl - If(drz(6) = 1, drz(7), 0)) & "'  where 有效日期 like ? and 批号=? and 项目ID=?"
                             Dim cmdk As New OleDb.OleDbCommand(knk, Conn)
                             ' OleDb placeholders are positional, so these values follow this WHERE
                             ' order (有效日期, 批号, 项目ID), which differs from the SELECT above.
@@ -219,7 +219,7 @@ Public Class Formtuipiao
                         End While
                         drzo.Close()
                         '**更新划价数据**
-                        Dim str As String = "update 划价收费 set 退款数量='" & sl & "',退款金额='" & je & "'" & "  where ID=val(?)" & " and 票号=?"
+                        Dim str As String = "update 划价收费 set 退票=1,退款数量='" & sl & "',退款金额='" & je & "'" & "  where ID=val(?)" & " and 票号=?"
                         Dim cmdd As New OleDb.OleDbCommand(str, Conn)
                         cmdd.Parameters.AddWithValue("?", drz(5) & "")
                         cmdd.Parameters.AddWithValue("?", Me.DataGridView2.CurrentRow.Cells(0).Value & "")

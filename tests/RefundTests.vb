@@ -71,6 +71,13 @@ Public Class RefundTests
                 form.Button2.PerformClick()
                 Assert.Equal(99, StockOf("YP001"))
                 Assert.Equal(48, StockOf("YP002"))
+
+                ' The whole ticket then puts back only what the item refunds left.
+                form.CheckBox1.Checked = True
+                form.Button2.PerformClick()
+                Assert.Equal(100, StockOf("YP001"))
+                Assert.Equal(50, StockOf("YP002"))
+                Assert.Equal(0L, Scalar("select count(*) from 划价收费 where 退票<>1 or login<>0 or 退款数量<>数量"))
             End Sub)
     End Sub
 
