@@ -150,8 +150,8 @@ Public Class Formtuipiao
         Dim a As Integer
         Dim x As Integer
 
-        ' Whole-ticket mode. Every row of the current ticket gets 退票=1 and login=0, which drops
-        ' it from the login=1 lists.
+        ' Whole-ticket mode. Every row of the current ticket gets login=0 here, which drops it from
+        ' the login=1 lists, and 退票=1 with its refund below.
         If Me.CheckBox1.Checked = True Then
             If Me.DataGridView3.RowCount <> 0 Then
                 Dim g As MsgBoxResult = MsgBox("确认要退款?", MsgBoxStyle.OkCancel, "退款")
