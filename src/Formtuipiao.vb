@@ -315,11 +315,12 @@ Public Class Formtuipiao
                 End If
 
                 Dim Cb As New OleDb.OleDbCommand
-                Cb.CommandText = "select count(票号) from 划价收费 where 票号=?"
+                Cb.CommandText = "select count(票号) from 划价收费 where 退票=1 and 票号=?"
                 Cb.Connection = Conn
                 Cb.Parameters.AddWithValue("?", Me.DataGridView2.CurrentRow.Cells(0).Value & "")
                 Dim z As Double = Cb.ExecuteScalar
 
+                ' With no row flagged 退票=1 there is nothing to sum or print.
                 If z > 0 Then
                     ' Both sums cover only the rows already flagged 退票=1.
                     Dim stq As String = "Select sum(退款金额),sum(合计金额) From 划价收费 where 退票=1 and  票号=?"

@@ -131,6 +131,12 @@ Public Class RefundTests
                 Assert.Equal(0, Scalar("select sum(退票) from 划价收费"))
                 Assert.Equal(98, StockOf("YP001"))
                 Assert.Equal(47, StockOf("YP002"))
+
+                ' OK with no item row selected refunds nothing either.
+                form.DataGridView3.ClearSelection()
+                form.Button2.PerformClick()
+                Assert.Equal(0, Scalar("select sum(退票) from 划价收费"))
+                Assert.Equal(98, StockOf("YP001"))
             End Sub)
     End Sub
 End Class
