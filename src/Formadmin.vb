@@ -2,10 +2,10 @@ Public Class Formadmin
 
     Private Sub Formadmin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        Dim statue As Integer
+        Dim answer As MsgBoxResult
         ' DefaultButton2 makes No the default, so pressing Enter keeps the program open.
-        statue = MsgBox("是否退出？", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question)
-        If statue = MsgBoxResult.No Then
+        answer = MsgBox("是否退出？", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question)
+        If answer = MsgBoxResult.No Then
             e.Cancel = True
         Else
             ' End stops the process at once. Other open windows get no closing events of their
@@ -259,10 +259,8 @@ Public Class Formadmin
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
-        Dim I As Integer
-        ' 1 is AppWinStyle.NormalFocus. Shell starts the calculator and returns without waiting
-        ' for it to exit.
-        I = Shell("CALC.EXE", 1)
+        ' Shell starts the calculator and returns without waiting for it to exit.
+        Shell("CALC.EXE", AppWinStyle.NormalFocus)
     End Sub
 
     ''' <summary>
