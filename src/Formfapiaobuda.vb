@@ -255,7 +255,7 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         Dim b As Object = System.Drawing.Brushes.Black
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     ''' <summary>
@@ -263,7 +263,7 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
         Dim b As Object = System.Drawing.Brushes.Black
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     ''' <summary>
@@ -271,7 +271,7 @@ Public Class Formfapiaobuda
     ''' </summary>
     Private Sub DataGridView3_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView3.RowPostPaint
         Dim b As Object = System.Drawing.Brushes.Black
-        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, (CType(((e.RowBounds.Location.X + 10)), Single)), (CType(((e.RowBounds.Location.Y + 4)), Single)))
+        e.Graphics.DrawString(Convert.ToString((e.RowIndex + 1), System.Globalization.CultureInfo.CurrentUICulture), sender.Font, b, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
 
     ''' <summary>

@@ -96,7 +96,7 @@ Public Class Formjiliangdwset
     '行号
     Private Sub DataGridView1_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), _
-        sender.Font, Brushes.Black, CSng(e.RowBounds.Location.X + 10), CSng(e.RowBounds.Location.Y + 4))
+        sender.Font, Brushes.Black, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
     End Sub
     '回车跳到下一项
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress, TextBox2.KeyPress

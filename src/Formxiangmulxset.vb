@@ -88,8 +88,8 @@ Public Class Formxiangmulxset
         ' and 4 px down inside the row header.
         Dim brush = Brushes.Black
         e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), _
-        sender.Font, brush, CSng(e.RowBounds.Location.X + 10), _
-        CSng(e.RowBounds.Location.Y + 4))
+        sender.Font, brush, e.RowBounds.Location.X + 10, _
+        e.RowBounds.Location.Y + 4)
     End Sub
     '按键操作
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
