@@ -26,7 +26,7 @@ Public Class Formgongyingset
         Conn = New System.Data.OleDb.OleDbConnection(Provider & ";" & Database)
         Conn.Open()
         Dim myCommand As OleDbCommand
-        Dim myTableMappping As DataTableMapping
+        Dim myTableMapping As DataTableMapping
         Dim myDataAdapter As OleDbDataAdapter
         Dim myDataSet As DataSet
         Dim mySelectQuery As String = "Select 编号,名称,ID,助记码 From 供药单位"
@@ -34,15 +34,15 @@ Public Class Formgongyingset
         myDataAdapter = New OleDbDataAdapter()
         myDataAdapter.SelectCommand = myCommand
         '---define a new table mapping named Customers---
-        myTableMappping = New DataTableMapping("customers", "mapcust")
+        myTableMapping = New DataTableMapping("customers", "mapcust")
         myDataSet = New DataSet
-        With myTableMappping.ColumnMappings
+        With myTableMapping.ColumnMappings
             .Add("编号", "供药单位编号")
             .Add("名称", "供药单位名称")
             .Add("ID", "ID")
             .Add("助记码", "助记码")
         End With
-        myDataAdapter.TableMappings.Add(myTableMappping)
+        myDataAdapter.TableMappings.Add(myTableMapping)
         myDataAdapter.Fill(myDataSet, "customers")
         '---specifies the DataSet and the DataTable to bind to the DataGrid---
         DataGridView1.DataSource = myDataSet

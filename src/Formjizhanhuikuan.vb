@@ -202,13 +202,13 @@ Public Class Formjizhanhuikuan
         CmdPrint.Parameters.AddWithValue("?", DataGridView2.CurrentRow.Cells(1).Value & "")
 
         Dim DaD As OleDbDataAdapter
-        Dim SchoolDS As DataSet
+        Dim dsTicket As DataSet
         Dim tsct As DataTableMapping
         DaD = New OleDbDataAdapter
         DaD.SelectCommand = CmdPrint
 
         tsct = New DataTableMapping("customersg1", "mapcustg1")
-        SchoolDS = New DataSet
+        dsTicket = New DataSet
         With tsct.ColumnMappings
             .Add("姓名", "姓名")
             .Add("科室", "科室")
@@ -222,10 +222,10 @@ Public Class Formjizhanhuikuan
 
         End With
         DaD.TableMappings.Add(tsct)
-        DaD.Fill(SchoolDS, "customersg1")
+        DaD.Fill(dsTicket, "customersg1")
         ' BindingSource1 holds the receipt rows for this ticket while the modal print dialog is
         ' open. DataGridView4, which is bound to it, is never shown.
-        BindingSource1.DataSource = SchoolDS
+        BindingSource1.DataSource = dsTicket
         BindingSource1.DataMember = "mapcustg1"
         DataGridView4.DataSource = BindingSource1
 
@@ -323,7 +323,7 @@ Public Class Formjizhanhuikuan
             ' Only items that are unpaid and have 退票=0 are shown for the selected ticket.
             Dim Sqld As String = "Select ID,项目ID,项目名称,规格,单位,零售价,数量,合计金额 From 划价收费 where 退票=0 and 是否付款='否' and 票号=? ORDER BY ID DESC"
             Dim Cmdd As OleDbCommand, DaD As OleDbDataAdapter
-            Dim SchoolDS As DataSet
+            Dim dsTicket As DataSet
             Dim tsct As DataTableMapping
 
             Cmdd = New OleDbCommand(Sqld, Conn)
@@ -332,7 +332,7 @@ Public Class Formjizhanhuikuan
             DaD.SelectCommand = Cmdd
 
             tsct = New DataTableMapping("customerss", "mapcusts")
-            SchoolDS = New DataSet
+            dsTicket = New DataSet
             With tsct.ColumnMappings
                 .Add("ID", "ID")
                 .Add("项目ID", "项目ID")
@@ -345,8 +345,8 @@ Public Class Formjizhanhuikuan
 
             End With
             DaD.TableMappings.Add(tsct)
-            DaD.Fill(SchoolDS, "customerss")
-            DataGridView3.DataSource = SchoolDS
+            DaD.Fill(dsTicket, "customerss")
+            DataGridView3.DataSource = dsTicket
             DataGridView3.DataMember = "mapcusts"
             DataGridView3.Columns(0).Visible = False
             DataGridView3.Columns(1).Visible = False

@@ -290,8 +290,8 @@ Public Class Formtuipiao
                             Dim sq As Integer = drzs(0)
                             ' Adds the stored refund quantity back to the matching batch's stock,
                             ' e.g. 20 + 2 is written as '22'.
-                            Dim cn As String = "update 库存明细 set 库存数量='" & (sq + sl) & "'  where 有效日期 like ? and 批号=? and 项目ID=?"
-                            Dim cmdkc As New OleDb.OleDbCommand(cn, Conn)
+                            Dim sqlkc As String = "update 库存明细 set 库存数量='" & (sq + sl) & "'  where 有效日期 like ? and 批号=? and 项目ID=?"
+                            Dim cmdkc As New OleDb.OleDbCommand(sqlkc, Conn)
                             ' Positional placeholders again: values follow the UPDATE's WHERE
                             ' order (有效日期, 批号, 项目ID), not the SELECT's.
                             cmdkc.Parameters.AddWithValue("?", rq)

@@ -27,12 +27,12 @@ Public Class Formxmzjmhjsf
         Sql = "Select 项目ID,供药单位,项目类型,项目名称,批号,有效日期,生产厂家,规格,单位,库存数量 From 库存明细 where 助记码 like ? and 库存数量>0 and 有效日期>#" & Now.ToShortDateString & "#"
         Cmd = New OleDbCommand(Sql, Conn)
         Cmd.Parameters.AddWithValue("?", TextBox1.Text & "%")
-        Dim daAuthors As New OleDbDataAdapter()
-        daAuthors.SelectCommand = Cmd
+        Dim da As New OleDbDataAdapter()
+        da.SelectCommand = Cmd
         '1. 创建 DataTableMapping 对象，可看作是针对单个表的映射
         Dim tMap As New System.Data.Common.DataTableMapping("customers", "mapcust")
         '2. 创建 DataSet 对象
-        Dim dsCustomers As New DataSet()
+        Dim ds As New DataSet()
         '3. 创建列的映射
         With tMap.ColumnMappings
             .Add("项目ID", "项目ID")
@@ -47,12 +47,12 @@ Public Class Formxmzjmhjsf
             .Add("库存数量", "库存数量")
         End With
         '4. 将 DataTableMapping 加入到 DataAdapter 的 TableMappings 中
-        daAuthors.TableMappings.Add(tMap)
+        da.TableMappings.Add(tMap)
         '5. 填充 DataSet 
-        daAuthors.Fill(dsCustomers, "customers")
+        da.Fill(ds, "customers")
 
         '== 关联 DataGrid 
-        DataGridView1.DataSource = dsCustomers
+        DataGridView1.DataSource = ds
         ' Fill targets "customers", but the table mapping renames it to "mapcust". The DataMember
         ' must use the mapped name or the grid binds nothing.
         DataGridView1.DataMember = "mapcust"
@@ -148,12 +148,12 @@ Public Class Formxmzjmhjsf
         End If
         ' As at Load, zero-stock and expired batches are left out.
         Cmd.Parameters.AddWithValue("?", Today)
-        Dim daAuthors As New OleDbDataAdapter()
-        daAuthors.SelectCommand = Cmd
+        Dim da As New OleDbDataAdapter()
+        da.SelectCommand = Cmd
         '1. 创建 DataTableMapping 对象，可看作是针对单个表的映射
         Dim tMap As New System.Data.Common.DataTableMapping("customers", "mapcust")
         '2. 创建 DataSet 对象
-        Dim dsCustomers As New DataSet()
+        Dim ds As New DataSet()
         '3. 创建列的映射
         With tMap.ColumnMappings
             .Add("项目ID", "项目ID")
@@ -168,12 +168,12 @@ Public Class Formxmzjmhjsf
             .Add("库存数量", "库存数量")
         End With
         '4. 将 DataTableMapping 加入到 DataAdapter 的 TableMappings 中
-        daAuthors.TableMappings.Add(tMap)
+        da.TableMappings.Add(tMap)
         '5. 填充 DataSet
-        daAuthors.Fill(dsCustomers, "customers")
+        da.Fill(ds, "customers")
 
         '== 关联 DataGrid 
-        DataGridView1.DataSource = dsCustomers
+        DataGridView1.DataSource = ds
         DataGridView1.DataMember = "mapcust"
 
         DataGridView1.Columns(0).Visible = False

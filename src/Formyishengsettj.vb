@@ -101,7 +101,7 @@ Public Class Formyishengsettj
         ' mapping's table name, or the grid shows nothing.
         Dim custMap As _
         New System.Data.Common.DataTableMapping("customers", "mapcust")
-        Dim book_ds As New DataSet()
+        Dim ds As New DataSet()
         With custMap.ColumnMappings
             .Add("编号", "医生编号")
             .Add("名称", "医生名称")
@@ -110,8 +110,8 @@ Public Class Formyishengsettj
             .Add("所属科室", "所属科室")
         End With
         da.TableMappings.Add(custMap)
-        da.Fill(book_ds, "customers")
-        Formyishengset.DataGridView1.DataSource = book_ds
+        da.Fill(ds, "customers")
+        Formyishengset.DataGridView1.DataSource = ds
         Formyishengset.DataGridView1.DataMember = "mapcust" '数据源更新并显示     
         ' Column indexes follow the SELECT order, so index 2 is ID, which stays hidden.
         Formyishengset.DataGridView1.Columns(0).Width = 105
