@@ -71,7 +71,6 @@ Public Class Formyonghuxg
         Dim cmd As OleDbCommand = New OleDbCommand(S1, Conn)     '执行查询 
         cmd.Parameters.AddWithValue("@Name", TextBox1.Text)
         Dim dr As OleDbDataReader = cmd.ExecuteReader
-        Dim S2 As String = "select * from 用户管理 where Name =?"
         Dim CMD2 As New OleDbCommand(S1, Conn)
         CMD2.Parameters.AddWithValue("@Name", TextBox1.Text)
         Dim Temp As Double = CDbl(CMD2.ExecuteScalar)
