@@ -113,7 +113,6 @@ Public Class Formxingmingsettj
     ''' </summary>
     Public Function getpy()
         Dim i As Integer
-        Dim chars As String
         Dim as_string As String
         Dim ls_char As String
         Dim ls_ret As String
