@@ -13,11 +13,11 @@ Public Class Formback
         End If
         ' Copying the file onto itself empties it (Mono truncates it before failing).
         If sfd.FileName = Database Then
-            MsgBox("不能备份到当前数据库文件", 48, "操作提示")
+            MsgBox("不能备份到当前数据库文件", MsgBoxStyle.Exclamation, "操作提示")
             Exit Sub
         End If
         File.Copy(Database, sfd.FileName, True)
-        MsgBox("数据备份成功", 64, "操作提示")
+        MsgBox("数据备份成功", MsgBoxStyle.Information, "操作提示")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

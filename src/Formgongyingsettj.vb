@@ -41,11 +41,11 @@ Public Class Formgongyingsettj
 
 
         If Trim(TextBox1.Text) = "" Then
-            MsgBox("请输入供药单位编号", 48, "操作提示")
+            MsgBox("请输入供药单位编号", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Focus()
         Else
             If Trim(TextBox2.Text) = "" Then
-                MsgBox("请输入供药单位名称", 48, "操作提示")
+                MsgBox("请输入供药单位名称", MsgBoxStyle.Exclamation, "操作提示")
                 TextBox2.Focus()
             Else
 
@@ -66,12 +66,12 @@ Public Class Formgongyingsettj
                 ' The name is checked before the code, so when both are duplicates only the name
                 ' is reported and cleared.
                 If num_mingcheng > 0 Then
-                    MsgBox("供药单位名称" & TextBox2.Text & " 已经存在", 48, "操作提示")
+                    MsgBox("供药单位名称" & TextBox2.Text & " 已经存在", MsgBoxStyle.Exclamation, "操作提示")
                     TextBox2.Focus()
                     TextBox2.Text = ""
                 Else
                     If num_bianhao > 0 Then
-                        MsgBox("供药单位编号" & TextBox1.Text & " 已经存在", 48, "操作提示")
+                        MsgBox("供药单位编号" & TextBox1.Text & " 已经存在", MsgBoxStyle.Exclamation, "操作提示")
                         TextBox1.Focus()
                         TextBox1.Text = ""
                     Else

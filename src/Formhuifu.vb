@@ -13,7 +13,7 @@ Public Class Formhuifu
         ' The dialog itself refuses a file that does not exist. Copying the database onto itself
         ' would empty it (Mono truncates it before failing).
         If ofd.FileName = Database Then
-            MsgBox("不能用当前数据库文件还原", 48, "操作提示")
+            MsgBox("不能用当前数据库文件还原", MsgBoxStyle.Exclamation, "操作提示")
             Exit Sub
         End If
         Dim value As MsgBoxResult = MsgBox("还原将覆盖当前的全部数据，确认要还原?", MsgBoxStyle.OkCancel, "操作提示")
@@ -23,7 +23,7 @@ Public Class Formhuifu
                 If child IsNot Me Then child.Close()
             Next
             File.Copy(ofd.FileName, Database, True)
-            MsgBox("数据还原成功", 64, "操作提示")
+            MsgBox("数据还原成功", MsgBoxStyle.Information, "操作提示")
         End If
     End Sub
 

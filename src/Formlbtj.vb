@@ -32,7 +32,7 @@ Public Class Formlbtj
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Trim(TextBox1.Text) = "" Then
-            MsgBox("请输入退库类型", 48, "操作提示")
+            MsgBox("请输入退库类型", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Focus()
             Return
         End If
@@ -46,7 +46,7 @@ Public Class Formlbtj
             com.Connection = Conn
             Dim num As Double = com.ExecuteScalar
             If num > 0 Then
-                MsgBox("退库类型" & TextBox1.Text & " 已经存在", 48, "操作提示")
+                MsgBox("退库类型" & TextBox1.Text & " 已经存在", MsgBoxStyle.Exclamation, "操作提示")
                 TextBox1.Focus()
                 TextBox1.Text = ""
                 Return

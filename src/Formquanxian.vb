@@ -39,13 +39,13 @@ Public Class Formquanxian
     '保存权限，下次登录时生效
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ComboBox1.Text = "" Then
-            MsgBox("请选择用户", 48, "操作提示")
+            MsgBox("请选择用户", MsgBoxStyle.Exclamation, "操作提示")
             ComboBox1.Focus()
             Exit Sub
         End If
         ' Without 系统管理 the logged-in user could not reach this window again.
         If Not CheckBox5.Checked AndAlso StrComp(ComboBox1.Text, Formlogin.UsernameTextBox.Text, CompareMethod.Text) = 0 Then
-            MsgBox("不能取消当前登录用户的系统管理权限", 48, "操作提示")
+            MsgBox("不能取消当前登录用户的系统管理权限", MsgBoxStyle.Exclamation, "操作提示")
             CheckBox5.Checked = True
             Exit Sub
         End If
@@ -56,7 +56,7 @@ Public Class Formquanxian
         cmd.Parameters.AddWithValue("@Name", ComboBox1.Text)
         cmd.ExecuteNonQuery()
         cmd.Dispose()
-        MsgBox("权限已保存，下次登录时生效", 64, "操作提示")
+        MsgBox("权限已保存，下次登录时生效", MsgBoxStyle.Information, "操作提示")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

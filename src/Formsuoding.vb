@@ -6,7 +6,7 @@ Public Class Formsuoding
             Me.Close()
             TextBox2.Clear()
         Else
-            MsgBox("密码错误，请重新输入", 0 + 0, "提示")
+            MsgBox("密码错误，请重新输入", MsgBoxStyle.OkOnly, "提示")
             TextBox2.Focus()
             TextBox2.Clear()
         End If
@@ -21,7 +21,7 @@ Public Class Formsuoding
                 Me.Close()
                 TextBox2.Clear()
             Else
-                MsgBox("密码错误，请重新输入", 0 + 0, "提示")
+                MsgBox("密码错误，请重新输入", MsgBoxStyle.OkOnly, "提示")
                 TextBox2.Focus()
                 TextBox2.Clear()
             End If

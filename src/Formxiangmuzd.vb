@@ -171,7 +171,7 @@ Public Class Formxiangmuzd
             xls.Workbooks(1).SaveCopyAs(xlsfile)
             xls.Quit()
             ProgressBar1.Visible = False
-            MsgBox("你已成功将数据导出到Excel文件", 64, "信息")
+            MsgBox("你已成功将数据导出到Excel文件", MsgBoxStyle.Information, "信息")
         End If
     End Sub
 

@@ -43,17 +43,17 @@ Public Class Formyonghu
     '添加用户，密码以Formyonghuxg相同的MD5保存
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Trim(TextBox1.Text) = "" Then
-            MsgBox("请输入用户名", 48, "操作提示")
+            MsgBox("请输入用户名", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Focus()
             Exit Sub
         End If
         If TextBox2.Text = "" Then
-            MsgBox("请输入密码", 48, "操作提示")
+            MsgBox("请输入密码", MsgBoxStyle.Exclamation, "操作提示")
             TextBox2.Focus()
             Exit Sub
         End If
         If TextBox2.Text <> TextBox3.Text Then
-            MsgBox("两次密码不一致", 48, "操作提示")
+            MsgBox("两次密码不一致", MsgBoxStyle.Exclamation, "操作提示")
             TextBox2.Clear()
             TextBox3.Clear()
             TextBox2.Focus()
@@ -62,7 +62,7 @@ Public Class Formyonghu
         Dim cmd As New OleDbCommand("select count(Name) from 用户管理 where Name = ?", Conn)
         cmd.Parameters.AddWithValue("@Name", TextBox1.Text)
         If cmd.ExecuteScalar() > 0 Then
-            MsgBox("用户名" & TextBox1.Text & " 已经存在", 48, "操作提示")
+            MsgBox("用户名" & TextBox1.Text & " 已经存在", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Clear()
             TextBox1.Focus()
             Exit Sub
@@ -83,7 +83,7 @@ Public Class Formyonghu
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Names compare without case, as the database's do.
         If StrComp(DataGridView1.CurrentRow.Cells(0).Value, Formlogin.UsernameTextBox.Text, CompareMethod.Text) = 0 Then
-            MsgBox("不能删除当前登录的用户", 48, "操作提示")
+            MsgBox("不能删除当前登录的用户", MsgBoxStyle.Exclamation, "操作提示")
             Exit Sub
         End If
         Dim value As MsgBoxResult = MsgBox("确认要删除?", MsgBoxStyle.OkCancel, "操作提示")

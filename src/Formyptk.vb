@@ -278,20 +278,20 @@ Public Class Formyptk
             ' The checks run in order: type, item name, quantity, then numeric quantity. The first
             ' failure focuses the offending control and stops.
             If Trim(Me.ComboBox1.Text) = "" Then
-                MsgBox("请输入退药类型", 48, "操作提示")
+                MsgBox("请输入退药类型", MsgBoxStyle.Exclamation, "操作提示")
                 ComboBox1.Focus()
                 Exit Sub
             End If
 
             If Trim(Me.TextBox1.Text) = "" Then
-                MsgBox("请输入项目名称", 48, "操作提示")
+                MsgBox("请输入项目名称", MsgBoxStyle.Exclamation, "操作提示")
                 TextBox1.Focus()
                 Exit Sub
             End If
 
 
             If Trim(Me.TextBox5.Text) = "" Then
-                MsgBox("请输入数量", 48, "操作提示")
+                MsgBox("请输入数量", MsgBoxStyle.Exclamation, "操作提示")
                 TextBox5.Focus()
                 Exit Sub
             End If
