@@ -134,7 +134,7 @@ Public Class Formgongyingsettj
 
     Public Function getpy()
         Dim mzwz As Integer, shuruzfc As String, pychar As String
-        shuruzfc = TextBox2.Text.ToString
+        shuruzfc = TextBox2.Text
         pychar = ""
 
         For mzwz = 1 To Len(shuruzfc)

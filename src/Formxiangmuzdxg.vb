@@ -85,7 +85,7 @@ Public Class Formxiangmuzdxg
 
     Public Function getpy()
         Dim mzwz As Integer, shuruzfc As String, pychar As String
-        shuruzfc = TextBox1.Text.ToString
+        shuruzfc = TextBox1.Text
         pychar = ""
         For mzwz = 1 To Len(shuruzfc)
             pychar = pychar & Formgongyingsettj.getpychar(Mid(shuruzfc, mzwz, 1))

@@ -117,7 +117,7 @@ Public Class Formxingmingsettj
         Dim ls_char As String
         Dim ls_ret As String
 
-        as_string = TextBox1.Text.ToString
+        as_string = TextBox1.Text
         ls_ret = ""
 
         For i = 1 To Len(as_string)

@@ -128,7 +128,7 @@ Public Class Formyishengsettj
     End Sub
 
     Public Function getpy()
-        Dim ori As String = Me.TextBox2.Text.ToString()
+        Dim ori As String = Me.TextBox2.Text
         Dim py As String = ""
         Dim i As Integer
 
