@@ -39,7 +39,7 @@ Public Class Formtuipiao
         Conn.Open()
 
         ' The refund amount display starts at 0.00.
-        Label5.Text = Format("0", "0.00")
+        Label5.Text = "0.00"
         Me.DateTimePicker2.Value = Now
         ' The default range is the last seven days up to now.
         Me.DateTimePicker1.Value = DateAdd("d", -7, Now)
@@ -612,8 +612,8 @@ Public Class Formtuipiao
         ' Refund amount is refund quantity times 零售价, e.g. 2 × 12.50 = 25, shown as "25.00".
         Dim tje As String = Me.DataGridView3.Item(8, x1).Value * Me.DataGridView3.Item(6, x1).Value
         Me.Label5.Text = Format(CDec(tje), "0.00")
-        Dim str As Double
-        str = DataGridView3.Item(0, x1).Value
+        Dim id As Double
+        id = DataGridView3.Item(0, x1).Value
         ' A refund quantity above the sold 数量 is rejected and reset to 0, which then clears the
         ' stored refund for this row.
         If Me.DataGridView3.Item(8, x1).Value > Me.DataGridView3.Item(7, x1).Value Then
@@ -625,16 +625,16 @@ Public Class Formtuipiao
         If tsl <> 0 Then
             ' Saved at once by ID, so the refund button later reads these values from the table
             ' rather than from the grid.
-            Dim groupb As String = "update 划价收费 set [退款数量]='" & CStr(tsl) & " ', [退款金额]='" & tje & " ' where ID=val('" & CStr(str) & "')"
-            Dim cmd_groupb As New OleDb.OleDbCommand(groupb, Conn)
-            cmd_groupb.ExecuteNonQuery()
-            cmd_groupb.Dispose()
+            Dim sqlSave As String = "update 划价收费 set [退款数量]='" & tsl & " ', [退款金额]='" & tje & " ' where ID=val('" & id & "')"
+            Dim cmdSave As New OleDb.OleDbCommand(sqlSave, Conn)
+            cmdSave.ExecuteNonQuery()
+            cmdSave.Dispose()
 
         ElseIf tsl = 0 Then
-            Dim croub As String = "update 划价收费 set [退款数量]=0,[退款金额]=0 where ID=val('" & CStr(str) & "')"
-            Dim cmd_croub As New OleDb.OleDbCommand(croub, Conn)
-            cmd_croub.ExecuteNonQuery()
-            cmd_croub.Dispose()
+            Dim sqlClear As String = "update 划价收费 set [退款数量]=0,[退款金额]=0 where ID=val('" & id & "')"
+            Dim cmdClear As New OleDb.OleDbCommand(sqlClear, Conn)
+            cmdClear.ExecuteNonQuery()
+            cmdClear.Dispose()
         End If
 
     End Sub

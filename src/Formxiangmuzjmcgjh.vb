@@ -79,7 +79,7 @@ Public Class Formxiangmuzjmcgjh
                 Cmd1.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
                 i = Cmd1.ExecuteScalar
                 If i = 0 Then
-                    Formcaigoujh.TextBox5.Text = Format("0", "0.00")
+                    Formcaigoujh.TextBox5.Text = "0.00"
                 Else
                     ' Last() is the Access aggregate for the final matched row. With no ORDER BY,
                     ' which row is last depends on the engine's read order. It yields one row, so
