@@ -73,8 +73,8 @@ Public Class Formyonghuxg
         Dim dr As OleDbDataReader = cmd.ExecuteReader
         Dim CMD2 As New OleDbCommand(S1, Conn)
         CMD2.Parameters.AddWithValue("@Name", TextBox1.Text)
-        Dim Temp As Double = CDbl(CMD2.ExecuteScalar)
-        If Temp <= 0 Then
+        Dim userId As Double = CDbl(CMD2.ExecuteScalar)
+        If userId <= 0 Then
             dr.Close()
             MsgBox("用户名" & TextBox1.Text & " 已经不存在", MsgBoxStyle.Exclamation, "操作提示")
             TextBox1.Focus()
