@@ -11,7 +11,7 @@ Public Class Formxiangmuzjm
     Dim Cmd As OleDbCommand, Rd As OleDbDataReader
     Dim Sql As String
 
-    Private Sub Formyishengsetks_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Formxiangmuzjm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Conn.Close()
     End Sub
 
@@ -19,7 +19,7 @@ Public Class Formxiangmuzjm
     ''' Conn must be open before TextBox1 is set, because setting it raises TextChanged, which
     ''' queries through Conn.
     ''' </summary>
-    Private Sub Formyishengsetks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Formxiangmuzjm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Conn = New OleDbConnection(Provider + ";" + Database)
         Conn.Open()
         TextBox1.Text = Formyprk.TextBox2.Text
