@@ -29,8 +29,8 @@ Public Class Formgongyaocgjh
         Cmd = New OleDbCommand(Sql, Conn)
         ' The % wildcard makes this a prefix match. For example, "zy" becomes "zy%".
         Cmd.Parameters.AddWithValue("?", TextBox1.Text & "%")
-        Dim cmdB As OleDbDataAdapter = New OleDbDataAdapter
-        cmdB.SelectCommand = Cmd
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter
+        da.SelectCommand = Cmd
         ' --- define a new table mapping named Customers  ---
         Dim mapcust As DataTableMapping = New DataTableMapping("customers", "mapcust")
         Dim myds As DataSet = New DataSet()
@@ -41,9 +41,9 @@ Public Class Formgongyaocgjh
             .Add("助记码", "助记码")
         End With
 
-        cmdB.TableMappings.Add(mapcust)
+        da.TableMappings.Add(mapcust)
         ' --- specifies the DataSet and the DataTable to bind to the DataGrid ---
-        cmdB.Fill(myds, "customers")
+        da.Fill(myds, "customers")
         DataGridView1.DataSource = myds
         DataGridView1.DataMember = "mapcust"
         DataGridView1.Columns(0).Width = 100
@@ -80,8 +80,8 @@ Public Class Formgongyaocgjh
         If TextBox1.Text <> "" Then
             Cmd.Parameters.AddWithValue("?", TextBox1.Text)
         End If
-        Dim cmdB As OleDbDataAdapter = New OleDbDataAdapter
-        cmdB.SelectCommand = Cmd
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter
+        da.SelectCommand = Cmd
         ' --- define a new table mapping named Customers  ---
         Dim mapcust As DataTableMapping = New DataTableMapping("customers", "mapcust")
         Dim myds As DataSet = New DataSet()
@@ -92,9 +92,9 @@ Public Class Formgongyaocgjh
             .Add("助记码", "助记码")
         End With
 
-        cmdB.TableMappings.Add(mapcust)
+        da.TableMappings.Add(mapcust)
         ' --- specifies the DataSet and the DataTable to bind to the DataGrid ---
-        cmdB.Fill(myds, "customers")
+        da.Fill(myds, "customers")
         ' Every keystroke binds a new DataSet, so the column widths and the hidden ID must be set
         ' again after each rebind.
         DataGridView1.DataSource = myds

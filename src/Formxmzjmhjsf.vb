@@ -60,7 +60,6 @@ Public Class Formxmzjmhjsf
         ' These indexes follow the SELECT list, where 0 = 项目ID and 9 = 库存数量. Reordering the SELECT
         ' breaks them, the TextChanged copy and the Enter handler.
         DataGridView1.Columns(0).Visible = False
-        DataGridView1.Columns(0).Visible = False
         DataGridView1.Columns(1).Visible = False
         DataGridView1.Columns(2).Visible = False
         DataGridView1.Columns(6).Visible = False
@@ -92,29 +91,29 @@ Public Class Formxmzjmhjsf
                 Formhuajiasf.Label21.Text = DataGridView1.CurrentRow.Cells(1).Value()
 
 
-                Dim lingshoujia As Double
-                Dim tianjialingshoujia As OleDbCommand
-                tianjialingshoujia = New OleDbCommand
+                Dim lsjcount As Double
+                Dim cmdcount As OleDbCommand
+                cmdcount = New OleDbCommand
                 ' The count is checked first so an item with no price row gets "0" in the billing
                 ' form instead of keeping the previous item's price.
-                tianjialingshoujia.CommandText = "select count(零售价) From 项目收费字典 where 项目ID=?"
-                tianjialingshoujia.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
-                tianjialingshoujia.Connection = Conn
-                lingshoujia = tianjialingshoujia.ExecuteScalar
-                If lingshoujia > 0 Then
+                cmdcount.CommandText = "select count(零售价) From 项目收费字典 where 项目ID=?"
+                cmdcount.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                cmdcount.Connection = Conn
+                lsjcount = cmdcount.ExecuteScalar
+                If lsjcount > 0 Then
                     '查询零售价
-                    Dim yanxuqi As String
-                    Dim yanxuqirixuanze As OleDbCommand
-                    Dim shixian As OleDbDataReader
-                    yanxuqi = "Select 零售价 From 项目收费字典 where 项目ID=?"
-                    yanxuqirixuanze = New OleDbCommand(yanxuqi, Conn)
-                    yanxuqirixuanze.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
-                    shixian = yanxuqirixuanze.ExecuteReader
+                    Dim sqllsj As String
+                    Dim cmdlsj As OleDbCommand
+                    Dim rdlsj As OleDbDataReader
+                    sqllsj = "Select 零售价 From 项目收费字典 where 项目ID=?"
+                    cmdlsj = New OleDbCommand(sqllsj, Conn)
+                    cmdlsj.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                    rdlsj = cmdlsj.ExecuteReader
                     ' If several price rows share the 项目ID, the last one read wins.
-                    Do Until shixian.Read = False
-                        Formhuajiasf.TextBox7.Text = shixian.Item(0)
+                    Do Until rdlsj.Read = False
+                        Formhuajiasf.TextBox7.Text = rdlsj.Item(0)
                     Loop
-                    yanxuqirixuanze.Dispose()
+                    cmdlsj.Dispose()
                 Else
                     Formhuajiasf.TextBox7.Text = "0"
 

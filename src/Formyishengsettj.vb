@@ -57,17 +57,17 @@ Public Class Formyishengsettj
         Dim bm As Double
         Dim mc As Double
         Dim mycmd As OleDbCommand = New OleDbCommand
-        Dim myresult As OleDbCommand = New OleDbCommand
+        Dim mccmd As OleDbCommand = New OleDbCommand
         mycmd.CommandText = "select count(编号) from 医生设置 where 编号 = ?"
         mycmd.Parameters.AddWithValue("@编号", TextBox1.Text)
         mycmd.Connection = Conn
         ' The duplicate checks use the untrimmed text, while the empty checks above use the
         ' trimmed text.
         bm = mycmd.ExecuteScalar
-        myresult.CommandText = "select count(名称) from 医生设置 where 名称 = ?"
-        myresult.Parameters.AddWithValue("@名称", TextBox2.Text)
-        myresult.Connection = Conn
-        mc = myresult.ExecuteScalar
+        mccmd.CommandText = "select count(名称) from 医生设置 where 名称 = ?"
+        mccmd.Parameters.AddWithValue("@名称", TextBox2.Text)
+        mccmd.Connection = Conn
+        mc = mccmd.ExecuteScalar
         ' The name is checked before the code, so if both are duplicates only the name message
         ' appears.
         If mc > 0 Then

@@ -191,11 +191,11 @@ Public Class Formyptk
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
 
 
-        Dim porw As Object    'object类型，新建一个实例对象porw
-        porw = Brushes.Black    '定义刷子所用颜色
+        Dim brush As Object    'object类型，新建一个实例对象brush
+        brush = Brushes.Black    '定义刷子所用颜色
         ' This draws the 1-based row number in the row header, inset 10 px right and 4 px down.
         ' Row index 0 shows as "1".
-        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, porw, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
+        e.Graphics.DrawString(Convert.ToString(e.RowIndex + 1, System.Globalization.CultureInfo.CurrentUICulture), sender.Font, brush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 4)
         '从0向下循环添加行号，偏移量如下，考虑到了行列标题
     End Sub
     Private Sub delToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles delToolStripMenuItem.Click
