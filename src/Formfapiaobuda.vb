@@ -21,8 +21,7 @@ Public Class Formfapiaobuda
         Conn = New OleDbConnection(Provider & ";" & Database)
         Conn.Open()
         DateTimePicker2.Value = Now
-        Dim dat As Date = DateAdd("d", -7, Now)
-        DateTimePicker1.Value = dat
+        DateTimePicker1.Value = DateAdd("d", -7, Now)
         ' ToShortDateString followed by CDate drops the time of day, so only the dates are
         ' compared. The default range is the last 7 days up to today.
         Sql = "Select 日期 From 划价收费 where login=1 and  日期 between #" & CDate(DateTimePicker1.Value.ToShortDateString) & "# and  #" & CDate(DateTimePicker2.Value.ToShortDateString) & "# group by 日期 ORDER BY 日期 DESC"

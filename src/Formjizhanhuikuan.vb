@@ -30,9 +30,7 @@ Public Class Formjizhanhuikuan
         DateTimePicker2.Value = Now
         ' The range defaults to the last seven days, but the list loaded below ignores it and
         ' shows every unpaid ticket until F2 is pressed.
-        Dim dt As DateTime = DateAdd("d", -7, Now)
-
-        DateTimePicker1.Value = dt
+        DateTimePicker1.Value = DateAdd("d", -7, Now)
         ' A ticket is stored as one row per item, and each row repeats the date, number, name and
         ' amount due. Grouping on those four columns leaves one row per ticket.
         Sql = "Select 日期,票号,姓名,应收金额 From 划价收费 where 退票=0  and 是否付款='否' group by 日期,票号,姓名,应收金额  ORDER BY 日期 DESC"
@@ -105,7 +103,7 @@ Public Class Formjizhanhuikuan
             ' current culture plus "%". A row matches only if its stored 日期 starts with that exact
             ' text.
             Sqls = "Select 日期,票号,姓名,应收金额 From 划价收费 where 退票=0 and 是否付款='否' and 日期 like ?  group by 日期,票号,姓名,应收金额  ORDER BY  日期 DESC"
-            Args = New Object() {CStr(CDate(DateTimePicker1.Value.ToShortDateString)) & "%"}
+            Args = New Object() {CDate(DateTimePicker1.Value.ToShortDateString) & "%"}
         Else
             If CDate(DateTimePicker1.Value.ToShortDateString) < CDate(DateTimePicker2.Value.ToShortDateString) Then
                 Sqls = "Select 日期,票号,姓名,应收金额 From 划价收费 where 退票=0 and 是否付款='否' and " & _

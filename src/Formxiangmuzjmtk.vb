@@ -67,7 +67,6 @@ Public Class Formxiangmuzjmtk
         DataGridView1.DataMember = "mapcust"
         ' Hides 项目ID, 供药单位, 项目类型, 生产厂家 and 规格. The indices follow the SELECT order.
         DataGridView1.Columns(0).Visible = False
-        DataGridView1.Columns(0).Visible = False
         DataGridView1.Columns(1).Visible = False
         DataGridView1.Columns(2).Visible = False
         DataGridView1.Columns(6).Visible = False

@@ -84,7 +84,6 @@ Public Class Formxingmingsettj
         colMap.Add("姓名", "姓名")
         colMap.Add("助记码", "助记码")
         colMap.Add("ID", "ID")
-        colMap = Nothing
         da.TableMappings.Add(tm)
         ' Fill dataset.
         da.Fill(ds, "customers")

@@ -110,7 +110,6 @@ Public Class Formyonghuxg
         '加载用户表格
         Dim CMD1 As OleDbCommand
         Dim sqlst As String
-        CMD1 = New OleDbCommand
         Dim varDA As OleDbDataAdapter
         Dim varDS As DataSet
         sqlst = "Select Name,Password From 用户管理"
