@@ -6,7 +6,7 @@ Public Class Formyprkprint
         ReportViewer1.Height = Me.Height
 
         ReportViewer1.ZoomMode = ZoomMode.Percent '设置显示比例
-        药品入库BindingSource.DataSource = FormYprk.DataGridView1.DataSource '外部源传值
+        药品入库BindingSource.DataSource = Formyprk.DataGridView1.DataSource '外部源传值
 
         ' Runs only after the binding source points at the stock-in grid's data, so the preview
         ' shows those rows.
